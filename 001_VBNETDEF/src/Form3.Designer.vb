@@ -1,0 +1,55 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Line20 As Label
+    Public WithEvents Line15 As Label
+    Public WithEvents Line16 As Label
+    Public WithEvents Line21 As Label
+    Public WithEvents Line22 As Label
+    Public WithEvents Line23 As Label
+    Public WithEvents Line24 As Label
+    Public WithEvents Line25 As Label
+    Public WithEvents Line26 As Label
+    Public WithEvents Line27 As Label
+    Public WithEvents Line28 As Label
+    Public WithEvents Line29 As Label
+    Public WithEvents Line30 As Label
+    Public WithEvents Line31 As Label
+    Public WithEvents Line32 As Label
+    Public WithEvents Line33 As Label
+    Public WithEvents Line34 As Label
+    Public WithEvents Line35 As Label
+    Public WithEvents Line36 As Label
+    Public WithEvents Line37 As Label
+    Public WithEvents Line38 As Label
+    Public WithEvents Line39 As Label
+    Public WithEvents Line40 As Label
+    Public WithEvents Line41 As Label
+    Public WithEvents Line42 As Label
+    Public WithEvents _Label17_0 As Label
+    Public WithEvents _Label18_0 As Label
+    Public WithEvents _Label19_0 As Label
+    Public WithEvents _Label20_0 As Label
+    Public WithEvents _Label17_1 As Label
+    Public WithEvents _Label18_1 As Label
+    Public WithEvents _Label19_1 As Label
+    Public WithEvents _Label20_1 As Label
+    Public WithEvents _Label21_0 As Label
+    Public WithEvents _Label22_0 As Label
+    Public WithEvents _Label21_1 As Label
+    Public WithEvents _Label22_1 As Label
+    Public WithEvents Frame2 As GroupBox
+    Public WithEvents Label11 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label12 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label14 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label15 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label16 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label17 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label18 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label19 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label20 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label21 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents HELPToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents Label22 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+End Class
