@@ -173,6 +173,7 @@ Module Module1
 		FileOpen(1, fnm, OpenMode.Input)
 		' Layout: a version line, then six camera records of ten fields each, then three trailing
 		' fields. A file that ends early raises an error and is reported as broken.
+		On Error GoTo ini_err2
 		Input(1, crt_ver)
 		If crt_ver <> capdspver Then
 			FileClose(1)
@@ -182,7 +183,6 @@ Module Module1
 			Exit Function
 		End If
 		
-		On Error GoTo ini_err2
 		For lp = 0 To 5
 			' Camera numbers run on across machines: n=1, lp=0 gives camera 7.
 			non = n * 6 + lp + 1
@@ -467,5 +467,13 @@ ini_err2:
 		' Mydir is joined with no separator, so it must end with a backslash.
 		fn = Module1.Mydir & "USBLANV4.chm"
 		Call Help.ShowHelp(FName, fn)
+	End Sub
+	' The start: checks the control files of the five monitoring machines 0..4, each problem in its own message.
+	Public Sub Main()
+		Mydir = My.Application.Info.DirectoryPath & IO.Path.DirectorySeparatorChar
+		Mydrv = ""
+		For n As Integer = 0 To 4
+			IniFilechk(n)
+		Next n
 	End Sub
 End Module
