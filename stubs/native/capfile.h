@@ -1,0 +1,12 @@
+/* The .cap archive of the CAPDPCTDLL stand-in (the stand-in's own simple format).
+   Written by JpgWrtLib/JpgSetLib (capdpctdll.c, monitor 004) as CAPSAV<n>_<yyyymmdd>_<hh>00.cap in the save folder,
+   read and rewritten by the CapEdit* session (capdpctdll_edit.c, editor 005).
+   The file is a sequence of records, nothing before, between or after them; each record is:
+     19 bytes  ASCII date-time "yyyy/mm/dd hh:mm:ss" (local time the frame was recorded)
+      4 bytes  JPEG size n, unsigned 32-bit little-endian
+      n bytes  the JPEG file of the frame */
+#ifndef CAPFILE_H
+#define CAPFILE_H
+#define CAP_DATE_LEN 19
+#define CAP_HDR_LEN (CAP_DATE_LEN + 4)
+#endif
