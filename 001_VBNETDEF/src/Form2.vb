@@ -125,7 +125,7 @@ Partial Friend Class Form2
 			Exit Sub
 		End If
 		er = dircreat_rtn(skipsw)
-		If er <> 0 Then
+		If er <> 0 And skipsw = 0 Then
 			msg = "指定されたデレクトリを作成できませんでした" & vbNewLine
 			msg = msg & "デレクトリが書き込み禁止かデレクトリの作成削除権限があるか確認して下さい"
 			msgdsp_rtn(msg, errcol)
@@ -415,6 +415,30 @@ Partial Friend Class Form2
 	
 	
 	''' <summary>
+	''' Fills the drive label from drv and the folder labels from the text boxes: units numbered 1
+	''' to 5, cameras 1 to 6, each piece ending in "\" because the callers join them as they are.
+	''' </summary>
+	Private Sub datasetrtn(ByVal drv As String)
+		Dim i As Integer
+		On Error Resume Next
+		
+		Label10.Text = drv & ":\"
+		Label4.Text = Text1.Text & "\"
+		Label5.Text = Text2.Text & "1\"
+		Label6.Text = Text2.Text & "2\"
+		Label7.Text = Text2.Text & "3\"
+		Label8.Text = Text2.Text & "4\"
+		Label9.Text = Text2.Text & "5\"
+		For i = 0 To 5
+			Label11.Item(i).Text = Text3.Text & CStr(i + 1) & "\"
+			Label12.Item(i).Text = Text3.Text & CStr(i + 1) & "\"
+			Label14.Item(i).Text = Text3.Text & CStr(i + 1) & "\"
+			Label15.Item(i).Text = Text3.Text & CStr(i + 1) & "\"
+			Label16.Item(i).Text = Text3.Text & CStr(i + 1) & "\"
+		Next 
+	End Sub
+	
+	''' <summary>
 	''' Paints the drive label, base label, unit labels and all 30 camera labels in a single OLE
 	''' colour.
 	''' </summary>
@@ -652,7 +676,7 @@ ERRHNDL:
 			Label7.BackColor = System.Drawing.ColorTranslator.FromOle(col)
 			dircreat_rtn = 1
 		Else
-			Label7.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 255, 0))
+			Label7.BackColor = System.Drawing.ColorTranslator.FromOle(okcol)
 		End If
 		For i = 0 To 5
 			kdir = krdir & Label14.Item(i).Text

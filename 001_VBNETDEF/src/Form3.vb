@@ -82,6 +82,30 @@ Partial Friend Class Form3
     ''' </summary>
     Private Shared m_InitializingDefInstance As Boolean
 
+    Public Sub New()
+        MyBase.New()
+        If m_vb6FormDefInstance Is Nothing Then
+            If m_InitializingDefInstance Then
+                m_vb6FormDefInstance = Me
+            End If
+        End If
+        InitializeComponent()
+    End Sub
+
+    Public Shared Property DefInstance() As Form3
+        Get
+            If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+                m_InitializingDefInstance = True
+                m_vb6FormDefInstance = New Form3()
+                m_InitializingDefInstance = False
+            End If
+            DefInstance = m_vb6FormDefInstance
+        End Get
+        Set(ByVal Value As Form3)
+            m_vb6FormDefInstance = Value
+        End Set
+    End Property
+
     ''' <summary>
     ''' A class-level Dim is Private. These Integer switches hold 0 until code assigns them.
     ''' </summary>

@@ -182,6 +182,11 @@ ERROR_Renamed:
 			chk = MsgBox("デレクトリにエラーが有りますが続行しますか？", MsgBoxStyle.OkCancel)
 			If chk = MsgBoxResult.Cancel Then Exit Sub
 		End If
+		' The file is written from row 5, so the folders shown on screen go there first.
+		svpath(5) = Label10.Text & Label4.Text
+		For j = 0 To 5
+			path(5, j) = svpath(5) & Label11(j).Text
+		Next 
 		For j = 0 To 4
 			' A result of 0 means the ini file could not be written. Each of the five passes
 			' reports its own failure.
@@ -345,6 +350,22 @@ ERROR_Renamed:
 			Label11(cnt).Text = getpath(Mid(path(5, cnt), 4), 2)
 		Next 
 		Call colset(defcol)
+	End Sub
+	
+	''' <summary>
+	''' Fills the drive label from drv and the folder labels from the text boxes, cameras numbered
+	''' 1 to 6 as Form5_Load reads them back.
+	''' </summary>
+	Private Sub dataedtrtn(ByVal drv As String)
+		Dim cnt As Integer
+		
+		On Error Resume Next
+		
+		Label10.Text = drv & ":\"
+		Label4.Text = Text1.Text & "\"
+		For cnt = 0 To 5
+			Label11(cnt).Text = Text3.Text & CStr(cnt + 1) & "\"
+		Next 
 	End Sub
 	
 	Private Sub colset(ByVal col As Integer)

@@ -443,8 +443,8 @@ RecoverStatementBlock:
 		Dim dirwk As String
 		Dim filelen As Integer
 		
-		' -1 (True) means read; 0 means the file is missing or an error occurred. A version
-		' mismatch leaves slot 5 unchanged and still returns -1.
+		' -1 (True) means read; 0 means the file is missing, of another version or an error
+		' occurred.
 		capdirget = -1
 		ChDir(mydir)
 		
@@ -479,6 +479,8 @@ RecoverStatementBlock:
 				Input(1, udir2)
 				crtmode(5) = Val(fcrt)
 				svpath(5) = patheset(udir2)
+			Else
+				capdirget = 0
 			End If
 			FileClose(1)
 		Else
