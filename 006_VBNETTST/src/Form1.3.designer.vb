@@ -1643,7 +1643,7 @@ Partial Class Form1
         Me.Label4_4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label4_4.Size = New System.Drawing.Size(20, 17)
         Me.Label4_4.TabIndex = 89
-        Me.Label4_4.Text = "231"
+        Me.Label4_4.Text = "23"
         Me.Label4_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'Label4_3
@@ -2061,7 +2061,7 @@ Partial Class Form1
         Me.Text8_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Text8_0.Size = New System.Drawing.Size(121, 19)
         Me.Text8_0.TabIndex = 38
-        Me.Text8_0.Text = "c:\cap\cap3\w1\"
+        Me.Text8_0.Text = "c:\cap3\w1\"
         '
         'Command9_0
         '

@@ -21,6 +21,254 @@ Partial Friend Class Form1
 			m_vb6FormDefInstance = Value
 		End Set
 	End Property
+	Private tm2cnt As Integer
+	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Dim ret As Integer
+		' Row no 0..4 is a machine (１号機..５号機); index idx 0..5 in each array is window idx+1.
+		btnary1 = New Button() {Command1_0, Command1_1, Command1_2, Command1_3, Command1_4, Command1_5}
+		btnary4 = New Button() {Command4_0, Command4_1, Command4_2, Command4_3, Command4_4, Command4_5}
+		btnary5 = New Button() {Command5_0, Command5_1, Command5_2, Command5_3, Command5_4, Command5_5}
+		btnary6 = New Button() {Command6_0, Command6_1, Command6_2, Command6_3, Command6_4, Command6_5}
+		btnary7 = New Button() {Command7_0, Command7_1, Command7_2, Command7_3, Command7_4, Command7_5}
+		btnary2 = New Button() {Command2_0, Command2_1, Command2_2, Command2_3, Command2_4, Command2_5}
+		btnary8 = New Button() {Command8_0, Command8_1, Command8_2, Command8_3, Command8_4, Command8_5}
+		btnary9 = New Button() {Command9_0, Command9_1, Command9_2, Command9_3, Command9_4, Command9_5}
+		btnary10 = New Button() {Command10_0, Command10_1, Command10_2, Command10_3, Command10_4, Command10_5}
+		btnary11 = New Button() {Command11_0, Command11_1, Command11_2, Command11_3, Command11_4, Command11_5}
+		btnary14 = New Button() {Command14_0, Command14_1, Command14_2, Command14_3, Command14_4, Command14_5}
+		btnary15 = New Button() {Command15_0, Command15_1, Command15_2, Command15_3, Command15_4, Command15_5}
+		btnary16 = New Button() {Command16_0, Command16_1, Command16_2, Command16_3, Command16_4, Command16_5}
+		btnary17 = New Button() {Command17_0, Command17_1, Command17_2, Command17_3, Command17_4, Command17_5}
+		btnary18 = New Button() {Command18_0, Command18_1, Command18_2, Command18_3, Command18_4, Command18_5}
+		btnaryhnd(btnary1, AddressOf Command1_Click)
+		btnaryhnd(btnary4, AddressOf Command4_Click)
+		btnaryhnd(btnary5, AddressOf Command5_Click)
+		btnaryhnd(btnary6, AddressOf Command6_Click)
+		btnaryhnd(btnary7, AddressOf Command7_Click)
+		btnaryhnd(btnary2, AddressOf Command2_Click)
+		btnaryhnd(btnary8, AddressOf Command8_Click)
+		btnaryhnd(btnary9, AddressOf Command9_Click)
+		btnaryhnd(btnary10, AddressOf Command10_Click)
+		btnaryhnd(btnary11, AddressOf Command11_Click)
+		btnaryhnd(btnary14, AddressOf Command14_Click)
+		btnaryhnd(btnary15, AddressOf Command15_Click)
+		btnaryhnd(btnary16, AddressOf Command16_Click)
+		btnaryhnd(btnary17, AddressOf Command17_Click)
+		btnaryhnd(btnary18, AddressOf Command18_Click)
+		lblary1 = New Label() {Label1_0, Label1_1, Label1_2, Label1_3, Label1_4, Label1_5}
+		lblary2 = New Label() {Label2_0, Label2_1, Label2_2, Label2_3, Label2_4, Label2_5}
+		lblary3 = New Label() {Label3_0, Label3_1, Label3_2, Label3_3, Label3_4, Label3_5}
+		lblary4 = New Label() {Label4_0, Label4_1, Label4_2, Label4_3, Label4_4, Label4_5}
+		lblary5 = New Label() {Label5_0, Label5_1, Label5_2, Label5_3, Label5_4, Label5_5}
+		txtary6 = New TextBox() {Text6_0, Text6_1, Text6_2, Text6_3, Text6_4, Text6_5}
+		txtary7 = New TextBox() {Text7_0, Text7_1, Text7_2, Text7_3, Text7_4, Text7_5}
+		txtary8 = New TextBox() {Text8_0, Text8_1, Text8_2, Text8_3, Text8_4, Text8_5}
+		txtary9 = New TextBox() {Text9_0, Text9_1, Text9_2, Text9_3, Text9_4, Text9_5}
+		txtary10 = New TextBox() {Text10_0, Text10_1, Text10_2, Text10_3, Text10_4, Text10_5}
+		' The option and scroll handlers are joined here, after the designer has set their values,
+		' and run once so that filemode, bmpangle and bmpscale match the screen.
+		optary1 = New RadioButton() {Option1_0, Option1_1, Option1_2}
+		For Each obj As RadioButton In optary1
+			AddHandler obj.CheckedChanged, AddressOf Option1_CheckedChanged
+			Option1_CheckedChanged(obj, New System.EventArgs())
+		Next
+		hscary1 = New HScrollBar() {HScroll1_0, HScroll1_1}
+		For Each obj As HScrollBar In hscary1
+			AddHandler obj.ValueChanged, AddressOf HScroll1_ValueChanged
+		Next
+		HScroll1_ValueChanged(HScroll1_0, New System.EventArgs())
+		mydir = patheset(System.Windows.Forms.Application.StartupPath)
+		mydrive = ""
+		tmpdir = System.IO.Path.GetTempPath()
+		cnvfnm = tmpdir & "captestcnv.bmp"
+		totmsgbcl = System.Drawing.ColorTranslator.ToOle(Label23.BackColor)
+		' Label17 shows the JPG quality, 20 until the menu or the INI sets another.
+		JPGQUL_Click(JPGQUL_1, New System.EventArgs())
+		Command3.Enabled = False
+		Call Button1_Click(Button1, New System.EventArgs())
+		' Without a capture device the window still opens; 開始 then reports it through CapGo.
+		On Error Resume Next
+		hdrawdibDc = DrawDibOpen()
+		ret = InitCapture(0)
+	End Sub
+	Private Sub btnaryhnd(ByVal ary() As Button, ByVal hnd As EventHandler)
+		For Each obj As Button In ary
+			AddHandler obj.Click, hnd
+		Next
+	End Sub
+	Private Sub Form1_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+		Dim ret As Integer
+		On Error Resume Next
+		If capstsw <> 0 Then Call Command3_Click(Command3, New System.EventArgs())
+		ret = EndCapture()
+	End Sub
+	''' <summary>
+	''' Reads vbnettst.ini from mydir in the order Command12 writes it. A missing file or another
+	''' header leaves the screen as it is.
+	''' </summary>
+	Private Sub inifilefet()
+		Dim bf As String
+		Dim a As Integer
+		Dim txtary()() As TextBox = {txtary6, txtary7, txtary8, txtary9, txtary10}
+		On Error Resume Next
+		If Not File.Exists(mydir & inifnm) Then Exit Sub
+		FileOpen(1, mydir & inifnm, OpenMode.Input)
+		Input(1, bf)
+		If bf <> testcapver Then FileClose(1) : Exit Sub
+		For a = 0 To 29
+			Input(1, bf)
+			txtary(a \ 6)(a Mod 6).Text = bf
+		Next a
+		For a = 0 To 29
+			Input(1, bf)
+			capstflg(a) = Val(bf)
+		Next a
+		' The controls are set and their handlers set autost, filemode, bmpcnvmode, bmpangle,
+		' bmpscale and qualty.
+		Input(1, bf) : Check1.CheckState = Val(bf)
+		Input(1, bf) : optary1(Val(bf)).Checked = True
+		Input(1, bf) : Text12.Text = bf
+		Input(1, bf) : Check2.CheckState = Val(bf)
+		Input(1, bf) : hscary1(0).Value = Val(bf)
+		Input(1, bf) : hscary1(1).Value = Val(bf)
+		Input(1, bf) : JPGQUL_Click(JPGQULTY.MenuItems(CInt(Val(bf)) \ 10 - 1), New System.EventArgs())
+		FileClose(1)
+	End Sub
+	''' <summary>
+	''' Presses the send (sw 1) or stop (sw 0) button of destination a (0..29, row a \ 6).
+	''' </summary>
+	Private Sub sndbtnset(ByVal a As Integer, ByVal sw As Integer)
+		Dim sthnd() As EventHandler = New EventHandler() {AddressOf Command1_Click, AddressOf Command4_Click, AddressOf Command5_Click, AddressOf Command6_Click, AddressOf Command7_Click}
+		Dim edhnd() As EventHandler = New EventHandler() {AddressOf Command2_Click, AddressOf Command8_Click, AddressOf Command9_Click, AddressOf Command10_Click, AddressOf Command11_Click}
+		Dim stbtn()() As Button = {btnary1, btnary4, btnary5, btnary6, btnary7}
+		Dim edbtn()() As Button = {btnary2, btnary8, btnary9, btnary10, btnary11}
+		If sw = 1 Then
+			sthnd(a \ 6).Invoke(stbtn(a \ 6)(a Mod 6), New System.EventArgs())
+		Else
+			edhnd(a \ 6).Invoke(edbtn(a \ 6)(a Mod 6), New System.EventArgs())
+		End If
+	End Sub
+	' 初期設定: the settings saved by 設定保存 are read again and every destination is set by them.
+	Private Sub Button1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
+		Dim a As Integer
+		inifilefet()
+		For a = 0 To 29
+			sndbtnset(a, capstflg(a))
+		Next a
+	End Sub
+	' 全送信
+	Private Sub Button2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
+		Dim a As Integer
+		For a = 0 To 29
+			sndbtnset(a, 1)
+		Next a
+	End Sub
+	' 全停止
+	Private Sub Button3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button3.Click
+		Dim a As Integer
+		For a = 0 To 29
+			sndbtnset(a, 0)
+		Next a
+	End Sub
+	Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		' 0 RGB Capture, 1 BMP File, 2 JPG Capture.
+		If eventSender.Checked Then
+			filemode = Array.IndexOf(optary1, eventSender)
+		End If
+	End Sub
+	Private Sub HScroll1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		bmpangle = hscary1(0).Value
+		bmpscale = hscary1(1).Value
+	End Sub
+	Private Sub JPGQUL_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles JPGQUL_0.Click, JPGQUL_1.Click, JPGQUL_2.Click, JPGQUL_3.Click, JPGQUL_4.Click, JPGQUL_5.Click, JPGQUL_6.Click
+		' Item n reads 10*(n+1).
+		qualty = (eventSender.Index + 1) * 10
+		For Each obj As MenuItem In JPGQULTY.MenuItems
+			obj.Checked = obj Is eventSender
+		Next
+		Label17.Text = CStr(qualty)
+	End Sub
+	Private Sub HELPDISPLAY_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HELPDISPLAY.Click
+		HelpDisp(eventSender, eventArgs, Me)
+	End Sub
+	Private Sub VERSIONMENU_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VERSIONMENU.Click
+		MsgBox(testcapver, MsgBoxStyle.Information, Form1_Title)
+	End Sub
+	' Camera capture: the device reports each new frame with its size.
+	Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer4.Tick
+		Dim size_Renamed As Integer
+		size_Renamed = GetCapData()
+		If size_Renamed > 0 Then
+			GetCapture(size_Renamed)
+		End If
+	End Sub
+	' BMP File: every captime ms the next destination gets cap0.bmp or cap1.bmp, with the lamps
+	' handled as in GetCapture.
+	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
+		Dim a As Integer
+		Dim boxx As Integer
+		Dim boxy As Integer
+		Dim sdir As String
+		timcnt = timcnt + Timer1.Interval
+		If timcnt < captime Then Exit Sub
+		timcnt = 0
+		If runct = 0 Then
+			Label6.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 255, 255))
+			runct = 1
+		Else
+			Label6.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 180, 180))
+			runct = 0
+		End If
+		Text11.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(220, 220, 220))
+		If oldlmp <> 100 Then
+			sndlmp_set(oldlmp \ 6, oldlmp Mod 6, 1)
+			oldlmp = 100
+		End If
+		If oldtxt <> 100 Then
+			snderr_set(oldtxt \ 6, oldtxt Mod 6, 4)
+			oldtxt = 100
+		End If
+		a = getsndcnt(sndcnt)
+		If a < 0 Then
+			Text11.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(250, 250, 0))
+			Text11.Text = "送信先が有りません"
+			Exit Sub
+		End If
+		sndcnt = a
+		oldlmp = sndcnt
+		oldtxt = sndcnt
+		caplmpsw(sndcnt) = 1
+		boxx = sndcnt \ 6
+		boxy = sndcnt Mod 6
+		sndlmp_set(boxx, boxy, 3)
+		snderr_set(boxx, boxy, 3)
+		sdir = getsnddir(sndcnt)
+		If Not Directory.Exists(sdir) Then
+			sndlmp_set(boxx, boxy, 2)
+			snderr_set(boxx, boxy, 2)
+			Text11.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(250, 250, 0))
+			Text11.Text = "送信先ﾃﾞﾚｸﾄﾘ異常"
+			oldtxt = 100
+			Exit Sub
+		End If
+		a = BmpSend(sdir)
+	End Sub
+	' Trial notice of this unregistered copy, in the three steps the monitor shows it.
+	Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
+		If tm2cnt = 0 Then
+			tm2cnt = 1
+			Timer2.Interval = 10000
+			Label13.Text = " 【試用版】"
+		ElseIf tm2cnt = 1 Then
+			tm2cnt = 2
+			Timer2.Interval = 10000
+			Label13.Text = " 【御購入を御願い致します】"
+		Else
+			tm2cnt = 0
+			Timer2.Interval = 30000
+			Label13.Text = ""
+		End If
+	End Sub
 	Private Sub GetCapture(ByVal size_Renamed As Integer)
 		' Any failing statement below is skipped and execution carries on with the next one,
 		' including file opens and the video calls.
@@ -174,7 +422,7 @@ Partial Friend Class Form1
 				imghed.UseFlg2 = 1
 				imghed.hzk2 = LSet(outwork & "  ", 20)
 			End If
-			outwork = Text1.Text
+			outwork = Text11.Text
 			If pos = 0 Then
 				imghed.UseFlg1 = 1
 				imghed.hzk1 = LSet(outwork & "  ", 20)
@@ -405,6 +653,7 @@ Partial Friend Class Form1
 				' On a device failure the stop handler runs and the camera settings form opens.
 				Call Command3_Click(Command3, New System.EventArgs())
 				Call Command19_Click(Command19, New System.EventArgs())
+				Exit Sub
 			End If
 		Else
 			cap0fsw = 0
@@ -603,7 +852,7 @@ Partial Friend Class Form1
 		Form4.DefInstance.Visible = True
 		Form4.DefInstance.Enabled = True
 	End Sub
-	Private Sub Command21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command21.Click
+	Private Sub Command21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command21.Click, MenuEnd.Click
 		DefInstance.Close()
 	End Sub
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
@@ -699,5 +948,50 @@ Partial Friend Class Form1
 		cmdst(3, Index)
 		snderr_set(3, Index, 4)
 		snddir_enb(3, Index, 0)
+	End Sub
+	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Dim Index As Integer
+		Dim i As Integer
+		For i = 0 To UBound(btnary7, 1)
+			If eventSender Is btnary7(i) Then
+				Index = i
+				Exit For
+			End If
+		Next i
+		cmdenb(btnary7(Index), False)
+		cmdenb(btnary11(Index), True)
+		cmdst(4, Index)
+		snderr_set(4, Index, 4)
+		snddir_enb(4, Index, 0)
+	End Sub
+	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Dim Index As Integer
+		Dim i As Integer
+		For i = 0 To UBound(btnary8, 1)
+			If eventSender Is btnary8(i) Then
+				Index = i
+				Exit For
+			End If
+		Next i
+		cmdenb(btnary4(Index), True)
+		cmdenb(btnary8(Index), False)
+		cmded(1, Index)
+		snderr_set(1, Index, 0)
+		snddir_enb(1, Index, 1)
+	End Sub
+	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Dim Index As Integer
+		Dim i As Integer
+		For i = 0 To UBound(btnary9, 1)
+			If eventSender Is btnary9(i) Then
+				Index = i
+				Exit For
+			End If
+		Next i
+		cmdenb(btnary5(Index), True)
+		cmdenb(btnary9(Index), False)
+		cmded(2, Index)
+		snderr_set(2, Index, 0)
+		snddir_enb(2, Index, 1)
 	End Sub
 End Class

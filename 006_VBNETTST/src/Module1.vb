@@ -777,7 +777,7 @@ err2_4:
 			' pixel data is expected at byte 54.
 			FileGet(1, cap0bfmt)
 			cap0size = cap0bfmt.biSizeImage
-			ReDim cap0bpt(0 To cap0size)
+			ReDim cap0bpt(0 To cap0size - 1)
 			FileGet(1, cap0bpt)
 			
 			FileClose(1)
@@ -802,7 +802,7 @@ err2_4:
 			End If
 			FileGet(1, cap1bfmt)
 			cap1size = cap1bfmt.biSizeImage
-			ReDim cap1bpt(0 To cap1size)
+			ReDim cap1bpt(0 To cap1size - 1)
 			FileGet(1, cap1bpt)
 			FileClose(1)
 			
@@ -1087,7 +1087,7 @@ err2_4:
 		
 		FileGet(1, capwbfmt)
 		capwsize = capwbfmt.biSizeImage
-		ReDim capwbpt(0 To capwsize)
+		ReDim capwbpt(0 To capwsize - 1)
 		FileGet(1, capwbpt)
 		
 		FileClose(1)
