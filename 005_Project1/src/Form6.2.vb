@@ -123,6 +123,7 @@ Partial Friend Class Form6
 				If mode = 1 Then
 					idx = idx + 1
 					HScroll1.Value = idx
+					Call HScroll1_Change(idx)
 				Else
 					ret = capfget(idx)
 					If ret = 0 Then
@@ -481,10 +482,10 @@ Partial Friend Class Form6
 						tdidx(flkn) = idxm
 						thidx(flkn) = skn
 						fsize = FileLen(capfpath & libfnm(idxm, skn))
+						flkn = flkn + 1
 						capfnmd = VB.Right("        " & Str(Fix(fsize / 1000)), 8) & " KB"
 						strdat = VB.Right("   " & Str(flkn), 3) & " " & libfnm(idxm, skn) & capfnmd
 						List1.Items.Add(strdat)
-						flkn = flkn + 1
 					End If
 				Next
 			Next
@@ -559,6 +560,8 @@ Partial Friend Class Form6
 				End If
 			Else
 				ret = CapEditClose()
+				caplibsw = 0
+				Call boutonenable(1)
 			End If
 		Else
 			Image1.Image = Nothing
@@ -655,6 +658,7 @@ Partial Friend Class Form6
 		If idx > 1 Then
 			idx = idx - 1
 			HScroll1.Value = idx
+			Call HScroll1_Change(idx)
 		Else
 			ret = capfget(idx)
 			If ret = 0 Then

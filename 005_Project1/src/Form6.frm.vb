@@ -213,12 +213,13 @@ Partial Friend Class Form6
 	Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
 		If eventSender.Checked Then
 			Dim index As Short = Option1.GetIndex(eventSender)
-			' Index 5 is the aggregate choice and keeps selno. For the other indexes the list and
-			' path are reset only when the unit actually changes; selno is zero-based and shown as
-			' selno + 1.
+			' Index 5 is the aggregate choice and keeps selno; its list and path are reset. For the
+			' other indexes the list and path are reset only when the unit actually changes; selno
+			' is zero-based and shown as selno + 1.
 			If index = 5 Then
 				Text2.Text = "集計用"
 				capcnvfnmdir = ""
+				List1.Items.Clear()
 			Else
 				If selno <> index Then
 					capcnvfnmdir = ""
@@ -467,7 +468,7 @@ Partial Friend Class Form6
 		bmif.biClrUsed = 0
 		bmif.biClrImportant = 0
 		ksw = GetDIBits(cdc, sob, 0, bmp.bmHeight, wkbf(0), bmif, 0)
-		ksw = DeleteObject(cdc)
+		ksw = DeleteDC(cdc)
 		ksw = DeleteObject(sob)
 		ksw = DeleteObject(cob)
 		ksw = ReleaseDC(hwnd, dc)
@@ -544,9 +545,8 @@ Partial Friend Class Form6
 			HScroll1.Enabled = False
 			HScroll1.Enabled = True
 			' Maximum becomes LargeChange, and a scroll bar can only reach Maximum - LargeChange +
-			' 1, so the reachable range is just 1 until Maximum is raised. Setting Value here
-			' loads no frame, because HScroll1_Change has no Handles clause and runs only from
-			' EndScroll and the timer.
+			' 1, so the reachable range is just 1 until Maximum is raised. Setting Value loads no
+			' frame by itself (HScroll1_Change has no Handles clause), so it is called below.
 			HScroll1.Maximum = 1 + HScroll1.LargeChange - 1
 			HScroll1.Minimum = 1
 			HScroll1.Value = 1
@@ -564,6 +564,7 @@ Partial Friend Class Form6
 			HScroll1.Minimum = 1
 			HScroll1.Value = 1
 		End If
+		Call HScroll1_Change(HScroll1.Value)
 	End Sub
 	Public Sub piccopy()
 		Form8.DefInstance.Picture1.Image = Image1.Image

@@ -248,6 +248,7 @@ Module Module1
     Public Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As Integer, ByVal nx As Integer, ByVal ny As Integer) As Integer
     Public Declare Function GetObjectA Lib "gdi32" (ByVal hgdiobj As Integer, ByVal nblen As Integer, ByRef bmpobj As tagBITMAP) As Integer
     Public Declare Function DeleteObject Lib "gdi32" (ByVal hObject As Integer) As Integer
+    Public Declare Function DeleteDC Lib "gdi32" (ByVal hdc As Integer) As Integer
     ''' <summary>
     ''' to_hbit is the first element of a pixel buffer large enough for all requested scan lines,
     ''' for example one sized by bmtsizeset.
