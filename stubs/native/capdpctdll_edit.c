@@ -1,0 +1,226 @@
+/* Stands in for the editing calls of CAPDPCTDLL.dll (the capture library) that the editor 005 makes:
+   CapEditOpen/GetInf/GetRecInf/BmpDsp/AddJpgRec/SetJpgRec/DelJpgRec/SetDateInf/Save/Close (one edit session
+   of a .cap archive, format in capfile.h) and CapBitDateDisp (date stamp: plain stand-in, draws nothing). */
+#include <stdio.h>
+#include <stdlib.h>
+#include <string.h>
+#include <time.h>
+#include <unistd.h>
+#include "capfile.h"
+#include "common.h"
+
+#define EDIT_JPEG_QUALITY 80
+
+typedef struct {
+    char date[CAP_DATE_LEN + 1];
+    unsigned char *jpg;
+    long size;
+} caprec;
+
+typedef struct {                 /* CAPEDITRECINF of Module1 (20 bytes) */
+    int32_t recno, jpgsize;
+    int16_t yy, mm, dd, h, m, s;
+} capeditrecinf;
+
+static caprec *recs;
+static int nrec, caprecmax, opened;
+
+static void cap_path(char *out, size_t n, const char *dir, const char *name)
+{
+    char tmp[4096];
+    size_t l = strlen(dir);
+    snprintf(tmp, sizeof tmp, "%s%s%s", dir, (l && dir[l - 1] != '\\' && dir[l - 1] != '/') ? "/" : "", name);
+    unix_path(out, tmp, n);
+}
+
+static void session_free(void)
+{
+    for (int i = 0; i < nrec; i++) free(recs[i].jpg);
+    free(recs);
+    recs = NULL;
+    nrec = caprecmax = opened = 0;
+}
+
+/* Makes room for one more record at index i (0-based) and returns it. */
+static caprec *rec_insert(int i)
+{
+    if (nrec == caprecmax) {
+        int m = caprecmax ? caprecmax * 2 : 64;
+        caprec *r = realloc(recs, m * sizeof *r);
+        if (!r) return NULL;
+        recs = r;
+        caprecmax = m;
+    }
+    memmove(recs + i + 1, recs + i, (nrec - i) * sizeof *recs);
+    nrec++;
+    memset(recs + i, 0, sizeof *recs);
+    return recs + i;
+}
+
+/* Parses "yyyy/mm/dd hh:mm:ss" (trailing text ignored) into v[6]; 0 = ok. */
+static int date_parse(const char *s, int v[6])
+{
+    if (sscanf(s, "%d/%d/%d %d:%d:%d", v, v + 1, v + 2, v + 3, v + 4, v + 5) != 6) return 1;
+    if (v[1] < 1 || v[1] > 12 || v[2] < 1 || v[2] > 31 || v[3] < 0 || v[3] > 23 || v[4] < 0 || v[4] > 59 ||
+        v[5] < 0 || v[5] > 59 || v[0] < 0 || v[0] > 9999) return 1;
+    return 0;
+}
+
+/* The BMP file given, encoded as JPEG; size, <0 error. */
+static long bmp_to_jpeg(const char *bfnm, unsigned char **jpg)
+{
+    char path[4096];
+    dib24 img;
+    unix_path(path, bfnm, sizeof path);
+    if (bmp_read(path, &img)) return -1;
+    long n = jpeg_encode(&img, EDIT_JPEG_QUALITY, jpg);
+    dib_free(&img);
+    return n;
+}
+
+int CapEditClose(void)
+{
+    session_free();
+    return 0;
+}
+
+int CapEditOpen(const char *libdir, const char *fnm)
+{
+    char path[4096];
+    unsigned char *buf;
+    session_free();
+    cap_path(path, sizeof path, libdir ? libdir : "", fnm ? fnm : "");
+    long n = file_read_all(path, &buf);
+    if (n < 0) return 1;
+    long p = 0;
+    while (p < n) {
+        int v[6];
+        caprec *r;
+        if (n - p < CAP_HDR_LEN) break;
+        uint32_t sz = buf[p + 19] | buf[p + 20] << 8 | buf[p + 21] << 16 | (uint32_t)buf[p + 22] << 24;
+        if (sz > (uint32_t)(n - p - CAP_HDR_LEN) || !(r = rec_insert(nrec))) break;
+        memcpy(r->date, buf + p, CAP_DATE_LEN);
+        if (date_parse(r->date, v) || !(r->jpg = malloc(sz ? sz : 1))) { nrec--; break; }
+        memcpy(r->jpg, buf + p + CAP_HDR_LEN, sz);
+        r->size = sz;
+        p += CAP_HDR_LEN + sz;
+    }
+    free(buf);
+    if (p != n) {                /* not an archive of this format (or cut short) */
+        session_free();
+        return 2;
+    }
+    opened = 1;
+    return 0;
+}
+
+int CapEditGetInf(void)
+{
+    return nrec;
+}
+
+int CapEditGetRecInf(int recno, capeditrecinf *inf)
+{
+    int v[6];
+    if (!opened || recno < 1 || recno > nrec || !inf) return 1;
+    caprec *r = recs + recno - 1;
+    date_parse(r->date, v);
+    inf->recno = recno;
+    inf->jpgsize = (int32_t)r->size;
+    inf->yy = v[0]; inf->mm = v[1]; inf->dd = v[2];
+    inf->h = v[3]; inf->m = v[4]; inf->s = v[5];
+    return 0;
+}
+
+/* Writes the record's picture as a BMP file in the temp folder and puts that file's path into the window dspwnd. */
+int CapEditBmpDsp(int recno, int dspwnd)
+{
+    char path[4096];
+    dib24 img;
+    const char *tmp = getenv("TMPDIR");
+    if (!opened || recno < 1 || recno > nrec) return 1;
+    if (jpeg_decode(recs[recno - 1].jpg, recs[recno - 1].size, &img)) return 2;
+    snprintf(path, sizeof path, "%s/capeditdsp%d.bmp", tmp && *tmp ? tmp : "/tmp", (int)getpid());
+    int rc = bmp_write(path, &img);
+    dib_free(&img);
+    if (rc) return 3;
+    return control_set_text(dspwnd, path) ? 4 : 0;
+}
+
+/* flg 3: first record of an empty archive; 0: insert at recno; 1: insert after recno. */
+int CapEditAddJpgRec(int recno, const char *bfnm, int flg)
+{
+    int at;
+    unsigned char *jpg;
+    if (!opened) return 1;
+    if (flg == 3 && nrec == 0) at = 0;
+    else if ((flg == 0 || flg == 1) && recno >= 1 && recno <= nrec) at = recno - 1 + flg;
+    else return 1;
+    long n = bmp_to_jpeg(bfnm, &jpg);
+    if (n < 0) return 2;
+    caprec *r = rec_insert(at);
+    if (!r) { free(jpg); return 3; }
+    time_t t = time(NULL);
+    strftime(r->date, sizeof r->date, "%Y/%m/%d %H:%M:%S", localtime(&t));
+    r->jpg = jpg;
+    r->size = n;
+    return 0;
+}
+
+int CapEditSetJpgRec(int recno, const char *bfnm)
+{
+    unsigned char *jpg;
+    if (!opened || recno < 1 || recno > nrec) return 1;
+    long n = bmp_to_jpeg(bfnm, &jpg);
+    if (n < 0) return 2;
+    free(recs[recno - 1].jpg);
+    recs[recno - 1].jpg = jpg;
+    recs[recno - 1].size = n;
+    return 0;
+}
+
+int CapEditDelJpgRec(int recno)
+{
+    if (!opened || recno < 1 || recno > nrec) return 1;
+    free(recs[recno - 1].jpg);
+    memmove(recs + recno - 1, recs + recno, (nrec - recno) * sizeof *recs);
+    nrec--;
+    return 0;
+}
+
+int CapEditSetDateInf(int recno, const char *hzk)
+{
+    int v[6];
+    if (!opened || recno < 1 || recno > nrec || !hzk || date_parse(hzk, v)) return 1;
+    snprintf(recs[recno - 1].date, sizeof recs[recno - 1].date, "%04d/%02d/%02d %02d:%02d:%02d",
+             v[0], v[1], v[2], v[3], v[4], v[5]);
+    return 0;
+}
+
+/* Rewrites the archive from the session (through a temporary file renamed over it). */
+int CapEditSave(const char *libdir, const char *fnm)
+{
+    char path[4096], tmp[4200];
+    if (!opened) return 1;
+    cap_path(path, sizeof path, libdir ? libdir : "", fnm ? fnm : "");
+    snprintf(tmp, sizeof tmp, "%s.%d.tmp", path, (int)getpid());
+    FILE *f = fopen(tmp, "wb");
+    if (!f) return 2;
+    int ok = 1;
+    for (int i = 0; i < nrec && ok; i++) {
+        unsigned char sz[4] = { recs[i].size, recs[i].size >> 8, recs[i].size >> 16, recs[i].size >> 24 };
+        ok = fwrite(recs[i].date, 1, CAP_DATE_LEN, f) == CAP_DATE_LEN && fwrite(sz, 1, 4, f) == 4 &&
+             fwrite(recs[i].jpg, 1, recs[i].size, f) == (size_t)recs[i].size;
+    }
+    if (fclose(f) || !ok || rename(tmp, path)) {
+        remove(tmp);
+        return 3;
+    }
+    return 0;
+}
+
+/* Stamps the date text on a memory DC: a renderer, plain stand-in (succeeds, draws nothing). */
+int CapBitDateDisp(int hdc, int width, int high, int dsw, const char *dtxt)
+{
+    return 0;
+}
