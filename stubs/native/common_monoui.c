@@ -1,0 +1,98 @@
+/* WinForms from C for the native stand-ins: what the Windows DLLs did with window handles (write a result into a
+   window's text, show the common file dialog) done on the program's own Mono runtime through the embedding API.
+   Called from P/Invoke on the program's UI thread. */
+#include <stdio.h>
+#include <string.h>
+#include <stdlib.h>
+#include <sys/stat.h>
+#include <mono/metadata/appdomain.h>
+#include <mono/metadata/assembly.h>
+#include <mono/metadata/class.h>
+#include <mono/metadata/image.h>
+#include <mono/metadata/object.h>
+#include "common.h"
+
+static MonoClass *swf_class(const char *name)
+{
+    /* the caller is a managed thread, already attached, in its own domain (a test runner runs the program in an
+       application domain of its own): objects are made there, through mono_domain_get() */
+    MonoImage *img = mono_image_loaded("System.Windows.Forms");
+    return img ? mono_class_from_name(img, "System.Windows.Forms", name) : NULL;
+}
+
+/* the method of klass or of one of its bases */
+static MonoMethod *find_method(MonoClass *klass, const char *name, int nargs)
+{
+    for (; klass; klass = mono_class_get_parent(klass)) {
+        MonoMethod *m = mono_class_get_method_from_name(klass, name, nargs);
+        if (m) return m;
+    }
+    return NULL;
+}
+
+/* obj.name(args); NULL with *ok = 0 when missing or it threw */
+static MonoObject *call(MonoObject *obj, MonoClass *klass, const char *name, int nargs, void **args, int *ok)
+{
+    MonoMethod *m = find_method(klass, name, nargs);
+    MonoObject *exc = NULL, *r;
+    if (!m) { *ok = 0; return NULL; }
+    if (obj) m = mono_object_get_virtual_method(obj, m);
+    r = mono_runtime_invoke(m, obj, args, &exc);
+    if (exc) { *ok = 0; return NULL; }
+    return r;
+}
+
+static int set_string(MonoObject *obj, MonoClass *klass, const char *setter, const char *utf8)
+{
+    int ok = 1;
+    void *args[1] = { mono_string_new(mono_domain_get(), utf8) };
+    call(obj, klass, setter, 1, args, &ok);
+    return ok;
+}
+
+int control_set_text(intptr_t hwnd, const char *utf8)
+{
+    MonoClass *ctl = swf_class("Control");
+    int ok = 1;
+    void *args[1] = { &hwnd };
+    MonoObject *c;
+    if (!ctl) return -1;
+    c = call(NULL, ctl, "FromHandle", 1, args, &ok);
+    if (!c) return -1;
+    return set_string(c, ctl, "set_Text", utf8) ? 0 : -1;
+}
+
+int pick_file(const char *initial, const char *title, const char *filter, char *out, size_t n)
+{
+    MonoClass *k = swf_class("OpenFileDialog");
+    MonoObject *dlg, *r;
+    char flt[1024], dir[1024], *p;
+    struct stat st;
+    int ok = 1;
+    size_t l;
+    if (!k) return -1;
+    dlg = mono_object_new(mono_domain_get(), k);
+    mono_runtime_object_init(dlg);
+    /* VB6 filters separate names and patterns with LF or '|'; .NET wants '|' and no trailing one */
+    snprintf(flt, sizeof flt, "%s", filter ? filter : "");
+    for (p = flt; *p; p++) if (*p == '\n') *p = '|';
+    for (l = strlen(flt); l && flt[l - 1] == '|'; ) flt[--l] = 0;
+    if (*flt) set_string(dlg, k, "set_Filter", flt);
+    if (title && *title) set_string(dlg, k, "set_Title", title);
+    unix_path(dir, initial ? initial : "", sizeof dir);
+    if (*dir && stat(dir, &st) == 0 && S_ISDIR(st.st_mode)) {
+        set_string(dlg, k, "set_InitialDirectory", dir);
+    } else if ((p = strrchr(dir, '/')) != NULL) {
+        set_string(dlg, k, "set_FileName", p + 1);
+        *p = 0;
+        if (*dir && stat(dir, &st) == 0) set_string(dlg, k, "set_InitialDirectory", dir);
+    }
+    r = call(dlg, k, "ShowDialog", 0, NULL, &ok);
+    if (!r || *(int *)mono_object_unbox(r) != 1) return 1;   /* DialogResult.OK = 1 */
+    r = call(dlg, k, "get_FileName", 0, NULL, &ok);
+    if (!r) return 1;
+    p = mono_string_to_utf8((MonoString *)r);
+    snprintf(out, n, "%s", p);
+    mono_free(p);
+    return 0;
+}
