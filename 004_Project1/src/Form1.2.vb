@@ -332,21 +332,21 @@ Partial Friend Class Form1
             If fmzom = 0 Then
                 If sizechg = 1 Then
                     lbl2arry(Index).Text = prev
-                    zz = bmpinf.bmpwith.ToString("##0") + "*" + bmpinf.bmphigh.ToString("##0")
+                    zz = bmphd.biWidth.ToString("##0") + "*" + bmphd.biHeight.ToString("##0")
                     txt1arry(Index).Text = zz
                     If bmphd.biCompression = 0 Then
                         txt2arry(Index).Text = " RGB24"
                     Else
                         txt2arry(Index).Text = (IToC(bmphd.biCompression))
                     End If
-                    zz = bmpinf.jpgsize.ToString("###,###,##0") + " Byte"
+                    zz = bmphd.biSizeImage.ToString("###,###,##0") + " Byte"
                     txt3arry(Index).Text = zz
                 End If
             End If
             rtn = BitMapSetMemry(Index, hzk1_at)
             If (rtn = 0) Then
                 Dim zz2 As String
-                zz2 = "BitMapDisplay 実行エラーが発生しました"
+                zz2 = "BitMapSetMemry 実行エラーが発生しました"
                 msgdisp(zz2)
                 Return
             End If

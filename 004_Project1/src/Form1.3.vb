@@ -100,25 +100,25 @@ Partial Friend Class Form1
 
         vscr1arry = New VScrollBar() {VScroll1_0, VScroll1_1, VScroll1_2, VScroll1_3, VScroll1_4, VScroll1_5}
         For Each vscr1obj As VScrollBar In vscr1arry
-            AddHandler vscr1obj.Click, AddressOf VScroll1_Scroll
+            AddHandler vscr1obj.Scroll, AddressOf VScroll1_Scroll
         Next
 
 
         hscr1arry = New HScrollBar() {HScroll1_0, HScroll1_1, HScroll1_2, HScroll1_3, HScroll1_4, HScroll1_5}
         For Each hscr1obj As HScrollBar In hscr1arry
-            AddHandler hscr1obj.Click, AddressOf HScroll1_Scroll
+            AddHandler hscr1obj.Scroll, AddressOf HScroll1_Scroll
         Next
 
 
         hscr2arry = New HScrollBar() {HScroll2_0, HScroll2_1, HScroll2_2, HScroll2_3, HScroll2_4, HScroll2_5}
         For Each hscr2obj As HScrollBar In hscr2arry
-            AddHandler hscr2obj.Click, AddressOf HScroll2_Scroll
+            AddHandler hscr2obj.Scroll, AddressOf HScroll2_Scroll
         Next
 
 
         hscr3arry = New HScrollBar() {HScroll3_0, HScroll3_1, HScroll3_2, HScroll3_3, HScroll3_4, HScroll3_5}
         For Each hscr3obj As HScrollBar In hscr3arry
-            AddHandler hscr3obj.Click, AddressOf HScroll3_Scroll
+            AddHandler hscr3obj.Scroll, AddressOf HScroll3_Scroll
         Next
 
 

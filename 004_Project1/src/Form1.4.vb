@@ -313,7 +313,8 @@ Partial Friend Class Form1
 				
 				txt1arry(rc).BackColor = ColorTranslator.FromOle(txtbksv(rc))
 				
-				Commnd1arry(rc).Enabled = True
+				Commnd1arry(rc).Enabled = (ckstart(rc) = 0)
+				Commnd1arry(rc).Visible = True
 				Commnd2arry(rc).Visible = True
 				Commnd3arry(rc).Visible = True
 				lbl1arry(rc).Visible = True
@@ -365,7 +366,7 @@ Partial Friend Class Form1
 			End If
 			Form1.DefInstance.Refresh()
 			Form1.DefInstance.Visible = True
-			msgdisp("Normal_Click Start")
+			msgdisp("Normal_Click End")
 		End If
 	End Sub
 	

@@ -1,8 +1,5 @@
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
-#Region "Windows フォーム デザイナで生成されたコード "
-	Public Shared Property DefInstance As Form1
-#End Region
 	
 	''' <summary>
 	''' Lays the panels flagged in dbgflg out in 4:3 over the whole primary screen, hides their
@@ -519,7 +516,7 @@ Partial Friend Class Form1
 		WriteLine(1, "VBNETDSP V4.0")
 		For kki = 0 To 5
 			wkih = dbgflg(kki)
-			wkim = Strings.Right(at_run(1).ToString("#0"), 1)
+			wkim = Strings.Right(at_run(kki).ToString("#0"), 1)
 			wkii = Strings.Right(at_wrt(kki).ToString("#0"), 1)
 			wkib = Strings.Right(colmode(kki).ToString("#0"), 1)
 			' Right keeps only the last two digits, so 123 is written as "23". Single-digit fields
@@ -579,7 +576,7 @@ ErrorHandler:
 		WriteLine(1, "VBNETDSP V4.0")
 		For kki = 0 To 5
 			wkih = dbgflg(kki)
-			wkim = Strings.Right(at_run(1).ToString("#0"), 1)
+			wkim = Strings.Right(at_run(kki).ToString("#0"), 1)
 			wkii = Strings.Right(at_wrt(kki).ToString("#0"), 1)
 			wkib = Strings.Right(colmode(kki).ToString("#0"), 1)
 			wkir = Strings.Right(brtval(kki).ToString("#0"), 2)

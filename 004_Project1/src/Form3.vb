@@ -650,7 +650,7 @@ Friend Class Form3
 
     Public Sub MenuHelpIni_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MenuHelpIni.Click
         form6call = 0
-        ' This form stays disabled after Form6 is shown. Nothing in this class enables it again.
+        ' This form stays disabled while Form6 is shown; Form6 enables it again when it closes.
         DefInstance.Enabled = False
         Form6.DefInstance.Visible = True
     End Sub

@@ -163,6 +163,10 @@ Module Module1
     Public Const GWL_EXSTYLE As Short = (-20)
     Public Const GWL_USERDATA As Short = (-21)
     Public Const GWL_ID As Short = (-12)
+    ''' <summary>
+    ''' Window style bits of the title bar (WS_BORDER Or WS_DLGFRAME).
+    ''' </summary>
+    Public Const WS_CAPTION As Integer = &HC00000
 
     ''' <summary>
     ''' Command values for WinHelp.
