@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 ''' <summary>
 ''' Menu of the settings editor: opens the new setup Form2, the 30-camera editor Form3 and the
 ''' 6-camera editor Form5, and hides itself while one of them is open (their Closed handlers show
@@ -30,7 +29,7 @@ Friend Class Form1
 		' The ini files and the help file live beside the program; the file routines join names
 		' to mydir directly, so it ends in a separator.
 		mydir = System.Windows.Forms.Application.StartupPath & System.IO.Path.DirectorySeparatorChar
-		mydrive = VB.Left(mydir, 1)
+		mydrive = Microsoft.VisualBasic.Left(mydir, 1)
 		' Status colours (OLE), in the order of the legend captions.
 		defcol = RGB(192, 192, 192) ' 初期状態
 		errcol = RGB(255, 0, 0) ' エラー

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 

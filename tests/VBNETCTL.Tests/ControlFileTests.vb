@@ -1,4 +1,3 @@
-Imports System.IO
 
 Public Class ControlFileTests
     Private ReadOnly dir As String

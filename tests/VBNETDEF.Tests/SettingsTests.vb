@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.IO
-Imports System.Reflection
 
 ' The program builds its folders under the drive root "/:\" (the runtime's only drive "/" as VB6 shows it).
 Public Class SettingsTests

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Drives the settings screen Form3 and the monitor Form1 as the program joins them. Form3_Load takes the

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Drawing.Imaging
-Imports System.IO
 
 ''' <summary>
 ''' The monitor joined to its native stand-ins: Form3 starts monitoring a camera folder, frames are written there as

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Drawing
 
 Public Class EditorTests
     Private ReadOnly dir As String

@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Drawing.Imaging
-Imports System.IO
-Imports System.Text
 
 ''' <summary>The archive jobs of Form6 (open, browse, add, delete, date, save, convert) on the native stand-ins.</summary>
 Public Class NativeEditTests

@@ -1,5 +1,3 @@
-Imports System.Drawing
-Imports System.IO
 
 Public Class Form1Tests
     Private ReadOnly dir As String

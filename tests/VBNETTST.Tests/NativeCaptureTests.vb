@@ -1,4 +1,3 @@
-Imports System.IO
 
 ' Capture through the stand-in camera (vfwcapdll) and the picture helper (capvbdll), as 開始 runs it.
 Public Class NativeCaptureTests
