@@ -279,7 +279,7 @@ int BitMapCopy(int inno, int otno)
 
 static int cap_append(const char *jpgdir, int libno, const unsigned char *jpg, long len)
 {
-    char dir[4096], p[4200], hdr[CAP_HDR_LEN + 1];
+    char dir[4096], p[4200], date[CAP_DATE_LEN + 1];
     time_t t = time(NULL);
     struct tm tm;
     size_t l;
@@ -290,11 +290,9 @@ static int cap_append(const char *jpgdir, int libno, const unsigned char *jpg, l
     l = strlen(dir);
     snprintf(p, sizeof p, "%s%sCAPSAV%d_%04d%02d%02d_%02d00.cap", dir, l && dir[l - 1] != '/' ? "/" : "", libno,
              tm.tm_year + 1900, tm.tm_mon + 1, tm.tm_mday, tm.tm_hour);
-    strftime(hdr, sizeof hdr, "%Y/%m/%d %H:%M:%S", &tm);
-    hdr[CAP_DATE_LEN] = len; hdr[CAP_DATE_LEN + 1] = len >> 8;
-    hdr[CAP_DATE_LEN + 2] = len >> 16; hdr[CAP_DATE_LEN + 3] = len >> 24;
+    strftime(date, sizeof date, "%Y/%m/%d %H:%M:%S", &tm);
     if (!(f = fopen(p, "ab"))) return 0;
-    ok = fwrite(hdr, 1, CAP_HDR_LEN, f) == CAP_HDR_LEN && fwrite(jpg, 1, len, f) == (size_t)len;
+    ok = cap_write_rec(f, date, jpg, len);
     return fclose(f) == 0 && ok;
 }
 
@@ -304,7 +302,7 @@ int JpgWrtLib(const char *jpgdir, int libno, const char *ascdate)
     unsigned char *buf;
     long n;
     int ok;
-    if (libno < 0 || libno >= NSLOT || !slot[libno].px || (n = jpeg_encode(&slot[libno], 80, &buf)) <= 0) return 0;
+    if (libno < 0 || libno >= NSLOT || !slot[libno].px || (n = jpeg_encode(&slot[libno], CAP_JPEG_QUALITY, &buf)) <= 0) return 0;
     ok = cap_append(jpgdir, libno, buf, n);
     free(buf);
     return ok;
@@ -321,8 +319,5 @@ int JpgSetLib(const char *jpgdir, int libno, const char *ascdate)
 
 int GetDirName(const char *inidir, const char *fnm, const char *flt, int wnd)
 {
-    char out[4096], *p;
-    if (pick_file(inidir, fnm, flt, out, sizeof out)) return 1;
-    for (p = out; *p; p++) if (*p == '/') *p = '\\';
-    return control_set_text(wnd, out) ? 1 : 0;
+    return pick_file_into(inidir, fnm, flt, wnd);
 }

@@ -9,7 +9,6 @@
 #include "capfile.h"
 #include "common.h"
 
-#define EDIT_JPEG_QUALITY 80
 
 typedef struct {
     char date[CAP_DATE_LEN + 1];
@@ -73,7 +72,7 @@ static long bmp_to_jpeg(const char *bfnm, unsigned char **jpg)
     dib24 img;
     unix_path(path, bfnm, sizeof path);
     if (bmp_read(path, &img)) return -1;
-    long n = jpeg_encode(&img, EDIT_JPEG_QUALITY, jpg);
+    long n = jpeg_encode(&img, CAP_JPEG_QUALITY, jpg);
     dib_free(&img);
     return n;
 }
@@ -207,11 +206,8 @@ int CapEditSave(const char *libdir, const char *fnm)
     FILE *f = fopen(tmp, "wb");
     if (!f) return 2;
     int ok = 1;
-    for (int i = 0; i < nrec && ok; i++) {
-        unsigned char sz[4] = { recs[i].size, recs[i].size >> 8, recs[i].size >> 16, recs[i].size >> 24 };
-        ok = fwrite(recs[i].date, 1, CAP_DATE_LEN, f) == CAP_DATE_LEN && fwrite(sz, 1, 4, f) == 4 &&
-             fwrite(recs[i].jpg, 1, recs[i].size, f) == (size_t)recs[i].size;
-    }
+    for (int i = 0; i < nrec && ok; i++)
+        ok = cap_write_rec(f, recs[i].date, recs[i].jpg, recs[i].size);
     if (fclose(f) || !ok || rename(tmp, path)) {
         remove(tmp);
         return 3;

@@ -9,4 +9,15 @@
 #define CAPFILE_H
 #define CAP_DATE_LEN 19
 #define CAP_HDR_LEN (CAP_DATE_LEN + 4)
+#define CAP_JPEG_QUALITY 80   /* a frame or picture stored from a bitmap is encoded at this quality */
+#include <stdio.h>
+#include <stdint.h>
+
+/* Writes one record; 1 = ok. */
+static inline int cap_write_rec(FILE *f, const char *date, const unsigned char *jpg, uint32_t len)
+{
+    unsigned char sz[4] = { len, len >> 8, len >> 16, len >> 24 };
+    return fwrite(date, 1, CAP_DATE_LEN, f) == CAP_DATE_LEN && fwrite(sz, 1, 4, f) == 4 &&
+           fwrite(jpg, 1, len, f) == len;
+}
 #endif

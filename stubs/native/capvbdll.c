@@ -84,8 +84,5 @@ int BmpEdit(int dspwnd, int cwnd, const char *ibmp, const char *obmp, int scl, i
    window wnd and returns 0, else 1. */
 int GetDirName(const char *inidir, const char *fnm, const char *filter, int wnd)
 {
-    char path[4096], *p;
-    if (pick_file(inidir, fnm, filter, path, sizeof path)) return 1;
-    for (p = path; *p; p++) if (*p == '/') *p = '\\';
-    return control_set_text((intptr_t)wnd, path) ? 1 : 0;
+    return pick_file_into(inidir, fnm, filter, wnd);
 }

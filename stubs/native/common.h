@@ -30,5 +30,8 @@ int control_set_text(intptr_t hwnd, const char *utf8);   /* Control.FromHandle(h
 /* Shows System.Windows.Forms.OpenFileDialog (title, VB6-style filter "Name|*.bmp" with '|' or LF separators, initial path);
    on OK copies the chosen path to out and returns 0; non-zero when cancelled. */
 int pick_file(const char *initial, const char *title, const char *filter, char *out, size_t n);
+/* GetDirName of the DLLs: pick_file, then the chosen path, with '\' as the programs write paths, into the control
+   hwnd; 0 = chosen, 1 = cancelled or not written. */
+int pick_file_into(const char *initial, const char *title, const char *filter, intptr_t hwnd);
 
 #endif

@@ -96,3 +96,11 @@ int pick_file(const char *initial, const char *title, const char *filter, char *
     mono_free(p);
     return 0;
 }
+
+int pick_file_into(const char *initial, const char *title, const char *filter, intptr_t hwnd)
+{
+    char out[4096], *p;
+    if (pick_file(initial, title, filter, out, sizeof out)) return 1;
+    for (p = out; *p; p++) if (*p == '/') *p = '\\';
+    return control_set_text(hwnd, out) ? 1 : 0;
+}
