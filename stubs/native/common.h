@@ -33,5 +33,10 @@ int pick_file(const char *initial, const char *title, const char *filter, char *
 /* GetDirName of the DLLs: pick_file, then the chosen path, with '\' as the programs write paths, into the control
    hwnd; 0 = chosen, 1 = cancelled or not written. */
 int pick_file_into(const char *initial, const char *title, const char *filter, intptr_t hwnd);
+/* Shows img in the control behind hwnd as its BackgroundImage, stretched to the control (BackgroundImageLayout Stretch),
+   replacing and disposing the previous one; 0 = ok. */
+int control_show_dib(intptr_t hwnd, const dib24 *img);
+/* The client size of the control behind hwnd; 0 = ok. */
+int control_client_size(intptr_t hwnd, int *w, int *h);
 
 #endif
