@@ -190,7 +190,7 @@ ERROR_Renamed:
 		For j = 0 To 4
 			' A result of 0 means the ini file could not be written. Each of the five passes
 			' reports its own failure.
-			chk = capdirput("VBNETDSP.ini")
+			chk = capdirput("vbnetdsp.ini")
 			If chk = 0 Then
 				msg = "VBNETDSP.iniが作成できませんでした"
 				msgdsp_rtn(msg, chkcol)
@@ -271,7 +271,7 @@ ERROR_Renamed:
 			selno(i) = 0
 		Next 
 		
-		chk = capdirget("VBNETDSP.ini")
+		chk = capdirget("vbnetdsp.ini")
 		' If the ini cannot be read, row 5 is filled with fixed paths on drive C, so the form can
 		' still show and check six camera folders.
 		If chk = 0 Then

@@ -73,7 +73,7 @@ Module Module1
 	Public def_unit As String
 	Public def_cap As String
 
-    Public Const ctl_fnm = "VBNETCTL"					'Control.ini File
+    Public Const ctl_fnm = "vbnetctl"					'Control.ini File
 	
 	''' <summary>
 	''' First index is the unit number (0 to 5), and capdirget/capdirput always use slot 5. Second

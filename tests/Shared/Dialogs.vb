@@ -2,18 +2,21 @@
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Test helper shared by every test project: answers the program's modal message boxes (MsgBox) while a
+''' Test helper shared by every test project: answers the program's modal message boxes (MsgBox) and file dialogs while a
 ''' test drives a form, and keeps their texts so that a test can check what the program said.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.Yes
+    ''' <summary>The path a file dialog (the pickers of GetDirName) is answered with; Nothing cancels it.</summary>
+    Public PickFile As String
     Private WithEvents Poll As Timer
 
     ''' <summary>Clears the texts seen so far and starts answering with the given result.</summary>
     Public Sub Reset(Optional ByVal result As DialogResult = DialogResult.Yes)
         Messages.Clear()
         Answer = result
+        PickFile = Nothing
         If Poll Is Nothing Then
             Poll = New Timer()
             Poll.Interval = 50
@@ -28,6 +31,13 @@ Public Module Dialogs
                 Messages.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
                 f.DialogResult = Answer
                 f.Close()
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso f.Controls.OfType(Of ComboBox)().Any() Then
+                If PickFile Is Nothing Then
+                    CType(f.CancelButton, Button).PerformClick()
+                Else
+                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = PickFile
+                    CType(f.AcceptButton, Button).PerformClick()
+                End If
             End If
         Next
     End Sub

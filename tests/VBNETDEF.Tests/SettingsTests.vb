@@ -48,7 +48,7 @@ Public Class SettingsTests
         Return f
     End Function
 
-    ' Form2 creates the tree (新規作成) and saves VBNETCTL0..4.ini (保存), then closes.
+    ' Form2 creates the tree (新規作成) and saves vbnetctl0..4.ini (保存), then closes.
     Private Sub MakeTreeAndFiles()
         Dim f As Form2 = NewSetup()
         f.Command3.PerformClick()
@@ -87,7 +87,7 @@ Public Class SettingsTests
     Public Sub SaveWritesFiveFilesReadBack()
         MakeTreeAndFiles()
         For u As Integer = 0 To 4
-            Assert.True(File.Exists(IO.Path.Combine(dir, "VBNETCTL" & u & ".ini")))
+            Assert.True(File.Exists(IO.Path.Combine(dir, "vbnetctl" & u & ".ini")))
         Next
         path(3, 5) = "" : at_hed(3, 5) = "" : dbgflg(3, 5) = 0
         Assert.True(capcpget(3))
@@ -123,7 +123,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Form5SavesEditedFolders()
-        File.WriteAllText(IO.Path.Combine(dir, "VBNETDSP.ini"), """VBNETDSP V3.0""" & vbCrLf)
+        File.WriteAllText(IO.Path.Combine(dir, "vbnetdsp.ini"), """VBNETDSP V3.0""" & vbCrLf)
         Menu(Form1.DefInstance.Command3)
         Dim f As Form5 = Form5.DefInstance
         Assert.Equal({"VBNETDSP.iniが読み込めせん"}, Dialogs.Messages)
@@ -133,7 +133,7 @@ Public Class SettingsTests
         f.Command6.PerformClick()
         f.Command2.PerformClick()
         Pump()
-        Assert.Equal(-1, capdirget("VBNETDSP.ini"))
+        Assert.Equal(-1, capdirget("vbnetdsp.ini"))
         Assert.Equal("/:\" & name & "\", svpath(5))
         Assert.Equal("/:\" & name & "\CAM3\", path(5, 2))
         Menu(Form1.DefInstance.Command3)

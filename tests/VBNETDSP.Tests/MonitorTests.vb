@@ -94,6 +94,20 @@ Public Class MonitorTests
         Assert.True(s.Visible)
     End Sub
 
+    ' DIR: the folder of the file chosen in the dialog goes into the camera's box (with '\', as the DLL gives paths),
+    ' and cancelling leaves it; neither throws out of ChDrive.
+    <Fact>
+    Public Sub DirPutsChosenFolderIntoBox()
+        Dim s As Form3 = Start()
+        File.WriteAllBytes(Path.Combine(cam, "cap0.bmp"), New Byte(0) {})
+        Dialogs.PickFile = Path.Combine(cam, "cap0.bmp")
+        s.Command4_2.PerformClick()
+        Assert.Equal(cam.Replace("/", "\") & "\", s.Text1_2.Text)
+        Dialogs.PickFile = Nothing
+        s.Command4_2.PerformClick()
+        Assert.Equal(cam.Replace("/", "\") & "\", s.Text1_2.Text)
+    End Sub
+
     <Fact>
     Public Sub FrameWrittenToCameraFolderIsShown()
         Dim f As Form1 = Monitor()
