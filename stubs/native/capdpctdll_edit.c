@@ -1,6 +1,9 @@
 /* Stands in for the editing calls of CAPDPCTDLL.dll (the capture library) that the editor 005 makes:
    CapEditOpen/GetInf/GetRecInf/BmpDsp/AddJpgRec/SetJpgRec/DelJpgRec/SetDateInf/Save/Close (one edit session
-   of a .cap archive, format in capfile.h) and CapBitDateDisp (date stamp: plain stand-in, draws nothing). */
+   of a .cap archive, format in capfile.h) and CapBitDateDisp (stamps the date text in a small built-in font, white
+   on a black box, into a corner of the bitmap selected in a memory DC of libwin32.so). */
+#define _GNU_SOURCE              /* dladdr */
+#include <dlfcn.h>
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
@@ -215,8 +218,56 @@ int CapEditSave(const char *libdir, const char *fnm)
     return 0;
 }
 
-/* Stamps the date text on a memory DC: a renderer, plain stand-in (succeeds, draws nothing). */
+/* The bitmap selected in memory DC hdc. GDI objects live in libwin32.so (win32_gdi.c), another library that the
+   program loads from the folder of this one: gdi_dc_pixels is looked up in the copy already loaded. */
+static dib24 *dc_pixels(int hdc)
+{
+    static dib24 *(*fn)(int);
+    Dl_info di;
+    char path[4096];
+    if (!fn && dladdr((void *)dc_pixels, &di) && di.dli_fname) {
+        const char *sl = strrchr(di.dli_fname, '/');
+        snprintf(path, sizeof path, "%.*slibwin32.so", sl ? (int)(sl - di.dli_fname + 1) : 0, di.dli_fname);
+        void *lib = dlopen(path, RTLD_LAZY | RTLD_NOLOAD);
+        if (lib) fn = (dib24 * (*)(int))dlsym(lib, "gdi_dc_pixels");
+    }
+    return fn ? fn(hdc) : NULL;
+}
+
+/* 5x7 glyphs of "0123456789/:", a row a byte from the top, bit 4 = left column. */
+static const char font_chars[] = "0123456789/:";
+static const unsigned char font[12][7] = {
+    {14, 17, 19, 21, 25, 17, 14}, {4, 12, 4, 4, 4, 4, 14}, {14, 17, 1, 2, 4, 8, 31}, {31, 2, 4, 2, 1, 17, 14},
+    {2, 6, 10, 18, 31, 2, 2}, {31, 16, 30, 1, 1, 17, 14}, {6, 8, 16, 30, 17, 17, 14}, {31, 1, 2, 4, 8, 8, 8},
+    {14, 17, 17, 14, 17, 17, 14}, {14, 17, 17, 15, 1, 2, 12}, {1, 1, 2, 4, 8, 16, 16}, {0, 12, 12, 0, 12, 12, 0}};
+
+/* Fills a w x h rectangle at x, y (from the top left) of img with grey level v, clipped to the picture. */
+static void fill(dib24 *img, int x, int y, int w, int h, int v)
+{
+    for (int j = y < 0 ? 0 : y; j < y + h && j < img->h; j++)
+        for (int i = x < 0 ? 0 : x; i < x + w && i < img->w; i++)
+            memset(img->px + (size_t)(img->h - 1 - j) * dib_stride(img->w) + i * 3, v, 3);
+}
+
+/* Stamps the date text (digits, '/', ':', space; trailing spaces dropped) on the bitmap of memory DC hdc, white on a
+   black box, 4 pixels from the edges of the width x high picture in the corner dsw: 1 top left, 2 top right,
+   3 bottom left, 4 bottom right. Glyphs are doubled from 640 pixels wide. 0 = drawn. */
 int CapBitDateDisp(int hdc, int width, int high, int dsw, const char *dtxt)
 {
+    dib24 *img = dc_pixels(hdc);
+    int n = dtxt ? (int)strlen(dtxt) : 0, s = width >= 640 ? 2 : 1;
+    while (n && dtxt[n - 1] == ' ') n--;
+    if (!img || dsw < 1 || dsw > 4 || !n) return 1;
+    int bw = (n * 6 + 1) * s, bh = 9 * s;
+    int x = dsw % 2 ? 4 : width - 4 - bw, y = dsw < 3 ? 4 : high - 4 - bh;
+    fill(img, x, y, bw, bh, 0);
+    for (int c = 0; c < n; c++) {
+        const char *g = strchr(font_chars, dtxt[c]);
+        if (!g) continue;
+        for (int r = 0; r < 7; r++)
+            for (int b = 0; b < 5; b++)
+                if (font[g - font_chars][r] >> (4 - b) & 1)
+                    fill(img, x + (c * 6 + 1 + b) * s, y + (r + 1) * s, s, s, 255);
+    }
     return 0;
 }

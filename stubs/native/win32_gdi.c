@@ -2,7 +2,8 @@
    GetDC/ReleaseDC/GetClientRect, CreateCompatibleBitmap/CreateCompatibleDC/SelectObject/GetObjectA/GetMapMode/
    SetMapMode/GetDIBits/DeleteObject/DeleteDC, DrawDibOpen/DrawDibDraw/DrawDibClose.
    Device contexts and bitmaps are handles to pixel buffers in memory; no window is drawn: a window's DC has no
-   pixels and its client rectangle is empty. DrawDibDraw scales the source DIB into the bitmap selected in the DC. */
+   pixels and its client rectangle is empty. DrawDibDraw scales the source DIB into the bitmap selected in the DC.
+   gdi_dc_pixels hands that bitmap to CapBitDateDisp (libcapdpctdll.so), which looks it up with dlsym. */
 #include <stdlib.h>
 #include <string.h>
 #include "common.h"
@@ -54,6 +55,13 @@ static int bitmap_new(int w, int h)
         return 0;
     }
     return hb;
+}
+
+/* The pixels of the bitmap selected in memory DC hdc; NULL for any other handle. */
+dib24 *gdi_dc_pixels(int hdc)
+{
+    gdiobj *d = obj(hdc, GDI_MEMDC);
+    return d ? &objs[d->sel - GDI_BASE].img : NULL;
 }
 
 int GetDC(int hwnd)

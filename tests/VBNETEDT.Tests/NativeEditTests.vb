@@ -105,6 +105,21 @@ Public Class NativeEditTests
         Assert.Empty(Dialogs.Messages)
     End Sub
 
+    <Fact>
+    Public Sub DateIsStampedInTheChosenCorner()
+        Dim f As Form6 = OpenArchive()
+        Dim before As New Bitmap(f.Image1.Image)
+        f.Command19.PerformClick()
+        f.Combo5.Text = "右下"
+        f.Command18.PerformClick()
+        Dim after As Bitmap = CType(f.Image1.Image, Bitmap)
+        Dim changed = Function(x0 As Integer, y0 As Integer) Enumerable.Range(0, 160 * 30).Count(Function(i) _
+            before.GetPixel(x0 + i Mod 160, y0 + i \ 160) <> after.GetPixel(x0 + i Mod 160, y0 + i \ 160))
+        Assert.True(changed(after.Width - 160, after.Height - 30) > 100)
+        Assert.Equal(0, changed(0, 0))
+        Assert.Empty(Dialogs.Messages)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Form6.DefInstance.Command4.PerformClick()
         DrawDibClose(hdrawdibDc)
