@@ -31,12 +31,13 @@ Public Module Dialogs
                 Messages.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
                 f.DialogResult = Answer
                 f.Close()
-            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso f.Controls.OfType(Of ComboBox)().Any() Then
-                If PickFile Is Nothing Then
-                    CType(f.CancelButton, Button).PerformClick()
-                Else
-                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = PickFile
-                    CType(f.AcceptButton, Button).PerformClick()
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                ' a file dialog ends as its own 開く or キャンセル end it (Mono's FileDialog: CleanupOnClose, then the result)
+                Dim dlg As FileDialog = TryCast(f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), FileDialog)
+                If dlg IsNot Nothing Then
+                    If PickFile IsNot Nothing Then dlg.FileName = PickFile
+                    GetType(FileDialog).GetMethod("CleanupOnClose", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, Nothing)
+                    f.DialogResult = If(PickFile Is Nothing, DialogResult.Cancel, DialogResult.OK)
                 End If
             End If
         Next
