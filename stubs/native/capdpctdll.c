@@ -8,7 +8,10 @@
    - Start request (CmdDate_Get): the number the controller put after the program on its command line, 0 when none.
    - Slots 0..6 hold 24-bit pictures; display windows are a renderer and draw nothing.
    - Archives: JpgWrtLib/JpgSetLib append a record to CAPSAV<n>_<yyyymmdd>_<hh>00.cap in the given folder, in the
-     format of capfile.h (date-time of recording, JPEG size, the JPEG file). The descriptor text is not stored. */
+     format of capfile.h (date-time of recording, JPEG size, the JPEG file). The descriptor text is not stored.
+   - Playback (004's Form4): DspLibInf finds a channel's archives in a folder (how many, the newest by its name and
+     its record count), DspJpgInf counts the records of one, DspJpgLib decodes one record and shows it in a window
+     (control_show_dib), its date in the window JpgDispInit gave. */
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
@@ -313,6 +316,102 @@ int JpgSetLib(const char *jpgdir, int libno, const char *ascdate)
 {
     if (libno < 0 || libno >= NSLOT || !slot_jpg[libno]) return 0;
     return cap_append(jpgdir, libno, slot_jpg[libno], slot_jpglen[libno]);
+}
+
+/* ---- playback of the archives (004's Form4) ---- */
+
+typedef struct { int fken, dken; char fnm[64]; } JPEGLIB_INF;
+
+static intptr_t jpg_datewnd;   /* the window that gets the date of the record DspJpgLib shows */
+
+/* hWnd1: the playback window; hWnd2: the window whose text becomes the date of each record shown (0 = none) */
+int JpgDispInit(int hWnd1, int hWnd2) { jpg_datewnd = hWnd2; return 1; }
+int JpgDispEnd(void) { jpg_datewnd = 0; return 1; }
+
+/* the records of archive dir\name (a record cut short, still being written, does not count); the count, <0 when
+   unreadable; frame 1.. also gives that record's offset in *at (left alone when there is no such record) */
+static int cap_records(const char *dir, const char *name, int frame, unsigned char **buf, long *at)
+{
+    char p[4200];
+    size_t l = strlen(dir);
+    long n, o = 0;
+    int k = 0;
+    snprintf(p, sizeof p, "%s%s%s", dir, l && dir[l - 1] != '\\' && dir[l - 1] != '/' ? "/" : "", name);
+    if ((n = file_read_all(p, buf)) < 0) return -1;
+    while (n - o >= CAP_HDR_LEN) {
+        unsigned char *h = *buf + o + CAP_DATE_LEN;
+        uint32_t sz = h[0] | h[1] << 8 | h[2] << 16 | (uint32_t)h[3] << 24;
+        if (sz > (uint32_t)(n - o - CAP_HDR_LEN)) break;
+        if (++k == frame) *at = o;
+        o += CAP_HDR_LEN + sz;
+    }
+    return k;
+}
+
+/* channel libno's archives in libdir: how many (fken), the newest one's name (fnm) and its record count (dken);
+   0 when it has none */
+int DspLibInf(const char *libdir, int libno, JPEGLIB_INF *inf)
+{
+    char d[4096], pre[32];
+    struct dirent *e;
+    unsigned char *buf;
+    DIR *dp;
+    long at;
+    int k;
+    unix_path(d, libdir, sizeof d);
+    snprintf(pre, sizeof pre, "CAPSAV%d_", libno);
+    inf->fken = inf->dken = 0;
+    inf->fnm[0] = 0;
+    if (!(dp = opendir(d))) return 0;
+    while ((e = readdir(dp)) != NULL) {
+        size_t l = strlen(e->d_name);
+        if (strncmp(e->d_name, pre, strlen(pre)) || l < 4 || strcmp(e->d_name + l - 4, ".cap") || l >= sizeof inf->fnm)
+            continue;
+        inf->fken++;
+        if (strcmp(e->d_name, inf->fnm) > 0) strcpy(inf->fnm, e->d_name);   /* the name holds the date and hour */
+    }
+    closedir(dp);
+    if (!inf->fken || (k = cap_records(libdir, inf->fnm, 0, &buf, &at)) < 0) return 0;
+    free(buf);
+    inf->dken = k;
+    return 1;
+}
+
+/* the record count (dken) of archive libnm in libdir; 0 when unreadable */
+int DspJpgInf(const char *libdir, const char *libnm, JPEGLIB_INF *inf)
+{
+    unsigned char *buf;
+    long at;
+    int k = cap_records(libdir, libnm, 0, &buf, &at);
+    if (k < 0) return 0;
+    free(buf);
+    inf->dken = k;
+    return 1;
+}
+
+/* shows record frame (1 = first) of archive jpgdir\jpglib in window OtWnd, its date in JpgDispInit's date window;
+   typ is not used */
+int DspJpgLib(int typ, const char *jpgdir, const char *jpglib, int frame, int OtWnd)
+{
+    unsigned char *buf;
+    char date[CAP_DATE_LEN + 1];
+    long at = -1;
+    dib24 img;
+    int ok;
+    if (cap_records(jpgdir, jpglib, frame, &buf, &at) < 0) return 0;
+    ok = at >= 0;
+    if (ok) {
+        unsigned char *h = buf + at + CAP_DATE_LEN;
+        ok = !jpeg_decode(h + 4, h[0] | h[1] << 8 | h[2] << 16 | (long)h[3] << 24, &img);
+        memcpy(date, buf + at, CAP_DATE_LEN);
+        date[CAP_DATE_LEN] = 0;
+    }
+    free(buf);
+    if (!ok) return 0;
+    ok = control_show_dib(OtWnd, &img) == 0;
+    dib_free(&img);
+    if (ok && jpg_datewnd) control_set_text(jpg_datewnd, date);
+    return ok;
 }
 
 /* ---- folder picker: the chosen file's path (with '\' as the program writes paths) into the window hwnd ---- */
