@@ -6,7 +6,9 @@
    - Shared map: POSIX shared memory /capdpctdll_map; a program that opens it with version 0 (the controller's pair
      0,3) is side 0, every other program side 1; Send/heartbeat write the caller's side, Recv reads the other side.
    - Start request (CmdDate_Get): the number the controller put after the program on its command line, 0 when none.
-   - Slots 0..6 hold 24-bit pictures; display windows are a renderer and draw nothing.
+   - Slots 0..6 hold 24-bit pictures; BitDispWindSet gives a slot its window (004: the six panels, Form2 for slot 6),
+     where BitMapDisplay shows the slot's picture (with BitMapChange's colours) stretched as the control's
+     BackgroundImage; BitMapCopy into slot 6 shows the copy in its window (the enlarged view) at once.
    - Archives: JpgWrtLib/JpgSetLib append a record to CAPSAV<n>_<yyyymmdd>_<hh>00.cap in the given folder, in the
      format of capfile.h (date-time of recording, JPEG size, the JPEG file). The descriptor text is not stored. */
 #include <stdio.h>
@@ -190,13 +192,33 @@ int DspHelsEnd(void)
     return 1;
 }
 
-/* ---- display windows (renderer: draws nothing) ---- */
+/* ---- display windows: a slot's picture is shown in the window set for it ---- */
+
+static intptr_t slot_wnd[NSLOT];
 
 int BitDispInit(int hwnd) { return 1; }
 int BitDispEnd(void) { return 1; }
-int BitDispWindSet(int no, int hwnd) { return no >= 0 && no < NSLOT; }
-int BitDispWindReset(int no) { return no >= 0 && no < NSLOT; }
-int BitMapDisplay(int no) { return no >= 0 && no < NSLOT; }
+
+int BitDispWindSet(int no, int hwnd)
+{
+    if (no < 0 || no >= NSLOT) return 0;
+    slot_wnd[no] = hwnd;
+    return 1;
+}
+
+int BitDispWindReset(int no)
+{
+    if (no < 0 || no >= NSLOT) return 0;
+    slot_wnd[no] = 0;
+    return 1;
+}
+
+/* 0 when the slot holds no picture or could not be shown; a slot without a window shows nothing */
+int BitMapDisplay(int no)
+{
+    if (no < 0 || no >= NSLOT || !slot[no].px) return 0;
+    return !slot_wnd[no] || control_show_dib(slot_wnd[no], &slot[no]) == 0;
+}
 
 /* ---- bitmap slots ---- */
 
@@ -272,7 +294,7 @@ int BitMapCopy(int inno, int otno)
     memcpy(img.px, slot[inno].px, size);
     if (slot_jpg[inno] && (jpg = malloc(slot_jpglen[inno]))) memcpy(jpg, slot_jpg[inno], slot_jpglen[inno]);
     slot_set(otno, &img, jpg, jpg ? slot_jpglen[inno] : 0);
-    return 1;
+    return otno != 6 || BitMapDisplay(6);   /* the enlarged view: the monitor calls no BitMapDisplay(6) */
 }
 
 /* ---- recording ---- */

@@ -42,8 +42,11 @@ Public Class NativeMonitorTests
     End Sub
 
     ' As 006 finishes a frame: the picture, then cap.ctl naming its buffer (Pos 1 = cap0, Pos 0 = cap1) as unused.
-    Private Sub WriteFrame(ByVal wflg As Short, ByVal pos As Short, ByVal file As String, ByVal fmt As ImageFormat)
+    Private Sub WriteFrame(ByVal wflg As Short, ByVal pos As Short, ByVal file As String, ByVal fmt As ImageFormat, Optional ByVal fill As Integer = &HFF000000)
         Using bmp As New Bitmap(320, 240, PixelFormat.Format24bppRgb)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.Clear(Color.FromArgb(fill))
+            End Using
             bmp.Save(Path.Combine(cam, file), fmt)
         End Using
         Dim ctl As VIDEOCTLF
@@ -98,6 +101,17 @@ Public Class NativeMonitorTests
         Assert.Equal("JPG", Form1.DefInstance.Text2_0.Text)
         Assert.Equal(jpg.Length.ToString("###,###,##0") & " Byte", Form1.DefInstance.Text3_0.Text)
         Assert.Equal(jpg, rec.Skip(23).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub FrameBecomesThePanelsPicture()
+        StartMonitor()
+        WriteFrame(9, 1, "cap0.bmp", ImageFormat.Bmp, Color.FromArgb(200, 40, 90).ToArgb())
+        Records()
+        Dim pic As Bitmap = Form1.DefInstance.Picture1_0.BackgroundImage
+        Assert.Equal(ImageLayout.Stretch, Form1.DefInstance.Picture1_0.BackgroundImageLayout)
+        Assert.Equal(New Size(320, 240), pic.Size)
+        Assert.Equal(Color.FromArgb(200, 40, 90).ToArgb(), pic.GetPixel(160, 120).ToArgb())
     End Sub
 
     <Fact>
