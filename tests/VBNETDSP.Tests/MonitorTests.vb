@@ -147,6 +147,7 @@ Public Class MonitorTests
         f.Command3_0.PerformClick()
         Assert.False(f.Enabled)
         Assert.True(Form4.DefInstance.Visible)
+        Assert.Equal("録画データがありません", Form4.DefInstance.Label1.Text)
         Form4.DefInstance.Close()
         Assert.True(f.Enabled)
         f.MenuHelpVer.PerformClick()
@@ -160,6 +161,38 @@ Public Class MonitorTests
         Form2.DefInstance.Close()
         Assert.Equal(0, dispmode)
         Assert.False(Form2.DefInstance.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub PlaybackShowsRecordsOfChannelInTurn()
+        Dim f As Form1 = Monitor()
+        Dim cols() As Color = {Color.Red, Color.Lime, Color.Blue}
+        ' An archive as JpgSetLib writes it: per record the date, the JPEG size and the JPEG file.
+        Using w As New BinaryWriter(File.Create(Path.Combine(dir, "CAPSAV0_20240102_0300.cap")))
+            For i As Integer = 0 To 2
+                Dim jpg As New MemoryStream()
+                Using bmp As New Bitmap(32, 24)
+                    Graphics.FromImage(bmp).Clear(cols(i))
+                    bmp.Save(jpg, ImageFormat.Jpeg)
+                End Using
+                w.Write(Encoding.ASCII.GetBytes("2024/01/02 03:04:0" & i))
+                w.Write(CInt(jpg.Length))
+                w.Write(jpg.ToArray())
+            Next
+        End Using
+        f.Command3_0.PerformClick()
+        Dim p As Form4 = Form4.DefInstance
+        For i As Integer = 0 To 2
+            Dim shown As String = (i + 1) & " / 3"
+            WaitFor(Function() p.Label1.Text = shown)
+            Assert.Equal(shown, p.Label1.Text)
+            Dim c As Color = CType(p.Picture1.BackgroundImage, Bitmap).GetPixel(16, 12)
+            Assert.True(Math.Abs(CInt(c.R) - cols(i).R) + Math.Abs(CInt(c.G) - cols(i).G) + Math.Abs(CInt(c.B) - cols(i).B) < 60, c.ToString())
+        Next
+        Assert.Equal("2024/01/02 03:04:02", p.Label2.Text)
+        Pump(1000)
+        Assert.Equal("3 / 3", p.Label1.Text)
+        p.Close()
     End Sub
 
     <Fact>
