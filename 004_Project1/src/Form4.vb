@@ -10,7 +10,9 @@ Friend Class Form4
 	Inherits System.Windows.Forms.Form
 
 	Private Shared m_vb6FormDefInstance As Form4
-	Public WithEvents Picture1 As System.Windows.Forms.PictureBox
+	' A Panel, as Form1's Picture1_n: Mono leaves a PictureBox blank whose stretched 24-bit BackgroundImage is
+	' of the box's own size (a 640x480 frame here).
+	Public WithEvents Picture1 As System.Windows.Forms.Panel
 	Public WithEvents Label1 As System.Windows.Forms.Label
 	Public WithEvents Label2 As System.Windows.Forms.Label
 	Public WithEvents Timer1 As System.Windows.Forms.Timer
@@ -35,7 +37,7 @@ Friend Class Form4
 	End Sub
 
 	Private Sub InitializeComponent()
-		Me.Picture1 = New System.Windows.Forms.PictureBox
+		Me.Picture1 = New System.Windows.Forms.Panel
 		Me.Label1 = New System.Windows.Forms.Label
 		Me.Label2 = New System.Windows.Forms.Label
 		Me.Timer1 = New System.Windows.Forms.Timer
