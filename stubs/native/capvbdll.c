@@ -1,6 +1,7 @@
 /* Stands in for capvbdll.dll, the picture helper of the camera test (006): BMP to JPEG conversion (libjpeg),
    rotate/zoom editing of a BMP (nearest neighbour, same size as the source) and the file picker GetDirName.
-   Showing the result in a window (dspwnd) is a plain stand-in: nothing is drawn. */
+   BmpEdit and BmptoJpgEdit show the edited picture in their display window (dspwnd), stretched as the control's
+   BackgroundImage. */
 #include <math.h>
 #include <stdint.h>
 #include <string.h>
@@ -45,7 +46,9 @@ static int edit(dib24 *img, int scl, int ang, bmpstsinf *ti, struct timespec *t0
     return 0;
 }
 
-static int convert(const char *ibmp, const char *ojpg, int qal, int scl, int ang, int doedit, int tojpg, bmpstsinf *ti)
+/* the edit calls show the edited picture in dspwnd (when given) */
+static int convert(const char *ibmp, const char *ojpg, int qal, int scl, int ang, int doedit, intptr_t dspwnd, int tojpg,
+                   bmpstsinf *ti)
 {
     dib24 img;
     struct timespec t0;
@@ -55,6 +58,10 @@ static int convert(const char *ibmp, const char *ojpg, int qal, int scl, int ang
     if (!ibmp || !ojpg || bmp_read(ibmp, &img)) return -1;
     ti->tm1 = ms_since(&t0);
     if (doedit && edit(&img, scl, ang, ti, &t0)) { dib_free(&img); return -1; }
+    if (dspwnd) {
+        control_show_dib(dspwnd, &img);
+        ti->tm4 = ms_since(&t0);
+    }
     n = tojpg ? jpeg_write(ojpg, &img, qal) : bmp_write(ojpg, &img);
     ti->tm5 = tojpg ? ms_since(&t0) : 0;
     if (!tojpg) ti->tm1 += ms_since(&t0);
@@ -65,19 +72,19 @@ static int convert(const char *ibmp, const char *ojpg, int qal, int scl, int ang
 /* writes the JPEG and returns its size in bytes (-1 on error) */
 int BmptoJpgConvert(int cwnd, const char *ibmp, const char *ojpg, int qal, bmpstsinf *ti)
 {
-    return convert(ibmp, ojpg, qal, 1, 18, 0, 1, ti);
+    return convert(ibmp, ojpg, qal, 1, 18, 0, 0, 1, ti);
 }
 
-/* edits, then writes the JPEG; returns its size in bytes (-1 on error) */
+/* edits and shows, then writes the JPEG; returns its size in bytes (-1 on error) */
 int BmptoJpgEdit(int dspwnd, int cwnd, const char *ibmp, const char *ojpg, int qal, int scl, int ang, bmpstsinf *ti)
 {
-    return convert(ibmp, ojpg, qal, scl, ang, 1, 1, ti);
+    return convert(ibmp, ojpg, qal, scl, ang, 1, dspwnd, 1, ti);
 }
 
-/* edits and writes the BMP; 0 = ok */
+/* edits and shows, then writes the BMP; 0 = ok */
 int BmpEdit(int dspwnd, int cwnd, const char *ibmp, const char *obmp, int scl, int ang, bmpstsinf *ti)
 {
-    return convert(ibmp, obmp, 0, scl, ang, 1, 0, ti);
+    return convert(ibmp, obmp, 0, scl, ang, 1, dspwnd, 0, ti);
 }
 
 /* Shows a file picker; on OK puts the chosen path (with '\' separators, as the callers split it) into the

@@ -1,6 +1,7 @@
 /* Stands in for vfwcapdll.dll, the Video for Windows capture device of the camera test (006).
    A plain stand-in that produces frames: no camera is opened; CapGo starts a clock and every period a new
-   640x480 24-bit frame is generated (a colour pattern that moves from frame to frame), which WriteBmp stores. */
+   640x480 24-bit frame is generated (a colour pattern that moves from frame to frame), which WriteBmp stores and
+   VideoDisplay shows in the given window (stretched as the control's BackgroundImage). */
 #include <stdint.h>
 #include <time.h>
 #include "common.h"
@@ -70,7 +71,12 @@ int GetCapData(void)
 
 int VideoLock(int wnd) { make_frame(delivered); return 0; }
 int VideoUnlock(void) { locked = -1; return 0; }
-int VideoDisplay(int wnd) { return 0; }
+/* the locked frame (or the current one) in the window wnd */
+int VideoDisplay(int wnd)
+{
+    if (locked < 0 || !frame.px) make_frame(delivered);
+    return frame.px && control_show_dib(wnd, &frame) == 0 ? 0 : -1;
+}
 int GetBitWidth(void) { return CAP_W; }
 int GetBitHight(void) { return CAP_H; }
 

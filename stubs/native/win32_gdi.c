@@ -1,8 +1,10 @@
-/* Stands in for the user32/gdi32/msvfw32 calls of Get_bmtfile (editor 005 Form6, test program 006 Module1):
-   GetDC/ReleaseDC/GetClientRect, CreateCompatibleBitmap/CreateCompatibleDC/SelectObject/GetObjectA/GetMapMode/
+/* Stands in for the user32/gdi32/msvfw32 calls of Get_bmtfile and videodsp (editor 005 Form6, test program 006
+   Module1): GetDC/ReleaseDC/GetClientRect, CreateCompatibleBitmap/CreateCompatibleDC/SelectObject/GetObjectA/GetMapMode/
    SetMapMode/GetDIBits/DeleteObject/DeleteDC, DrawDibOpen/DrawDibDraw/DrawDibClose.
-   Device contexts and bitmaps are handles to pixel buffers in memory; no window is drawn: a window's DC has no
-   pixels and its client rectangle is empty. DrawDibDraw scales the source DIB into the bitmap selected in the DC. */
+   Device contexts and bitmaps are handles to pixel buffers in memory. GetClientRect gives the client size of the
+   control behind the window handle. DrawDibDraw scales the source DIB into the bitmap selected in a memory DC; onto
+   a window's DC (GetDC(hwnd)) it draws into a picture of the window's client size, which the window then shows as its
+   stretched BackgroundImage (a window DC keeps no pixels between calls). */
 #include <stdlib.h>
 #include <string.h>
 #include "common.h"
@@ -15,6 +17,7 @@ enum { GDI_FREE, GDI_WNDDC, GDI_MEMDC, GDI_BITMAP, GDI_DRAWDIB };
 typedef struct {
     int type;
     int sel;                     /* DC: selected bitmap; bitmap: DC it is selected into (0 = none) */
+    intptr_t hwnd;               /* window DC: its window */
     dib24 img;                   /* bitmap pixels */
 } gdiobj;
 
@@ -58,7 +61,9 @@ static int bitmap_new(int w, int h)
 
 int GetDC(int hwnd)
 {
-    return obj_new(GDI_WNDDC);
+    int hd = obj_new(GDI_WNDDC);
+    if (hd) objs[hd - GDI_BASE].hwnd = hwnd;
+    return hd;
 }
 
 int ReleaseDC(int hwnd, int hdc)
@@ -71,7 +76,11 @@ int ReleaseDC(int hwnd, int hdc)
 
 int GetClientRect(int hwnd, winrect *r)
 {
+    int w, h;
     memset(r, 0, sizeof *r);
+    if (control_client_size(hwnd, &w, &h)) return 0;
+    r->right = w;
+    r->bottom = h;
     return 1;
 }
 
@@ -190,22 +199,23 @@ int DrawDibClose(int hdd)
 }
 
 /* Scales the source rectangle of a 24/32-bit DIB (-1 sizes: the whole picture) onto the destination rectangle
-   of the bitmap selected in hdc (nearest pixel). A window DC has no pixels: nothing to draw. */
+   of the bitmap selected in hdc (nearest pixel); onto a window's DC, into a picture of the window's client size
+   that the window then shows. */
 int DrawDibDraw(int hdd, int hdc, int xd, int yd, int dxd, int dyd, const winbmih *fmt, const unsigned char *bits,
                 int xs, int ys, int dxs, int dys, int flags)
 {
     if (!obj(hdd, GDI_DRAWDIB) || !fmt || !bits) return 0;
     int sw = fmt->biWidth, sh = abs(fmt->biHeight), bpp = fmt->biBitCount;
     if ((bpp != 24 && bpp != 32) || fmt->biCompression != 0 || sw <= 0 || sh <= 0) return 0;
-    if (obj(hdc, GDI_WNDDC)) return 1;
-    gdiobj *d = obj(hdc, GDI_MEMDC);
-    if (!d) return 0;
-    dib24 *o = &objs[d->sel - GDI_BASE].img;
+    gdiobj *d = obj(hdc, GDI_MEMDC), *wd = obj(hdc, GDI_WNDDC);
+    dib24 win = { 0 }, *o = &win;
+    if (d) o = &objs[d->sel - GDI_BASE].img;
+    else if (!wd || control_client_size(wd->hwnd, &win.w, &win.h) || dib_alloc(&win, win.w, win.h)) return 0;
     if (dxs < 0) dxs = sw - xs;
     if (dys < 0) dys = sh - ys;
     if (dxd < 0) dxd = dxs;
     if (dyd < 0) dyd = dys;
-    if (xs < 0 || ys < 0 || dxs <= 0 || dys <= 0 || xs + dxs > sw || ys + dys > sh) return 0;
+    if (xs < 0 || ys < 0 || dxs <= 0 || dys <= 0 || xs + dxs > sw || ys + dys > sh) { dib_free(&win); return 0; }
     int sstride = (sw * bpp + 31) / 32 * 4, topdown = fmt->biHeight < 0;
     for (int y = 0; y < dyd; y++) {
         int oy = yd + y;                                     /* from the top */
@@ -220,5 +230,7 @@ int DrawDibDraw(int hdd, int hdc, int xd, int yd, int dxd, int dyd, const winbmi
             memcpy(orow + ox * 3, s, 3);
         }
     }
-    return 1;
+    int ok = d || control_show_dib(wd->hwnd, &win) == 0;
+    dib_free(&win);
+    return ok;
 }

@@ -47,6 +47,25 @@ Public Class NativeCaptureTests
     End Sub
 
     <Fact>
+    Public Sub CapturedFrameIsShownInPreviewAndFileWindow()
+        Dim f As Form1 = Form1.DefInstance
+        CaptureOne(f.Option1_0, CheckState.Unchecked)
+        Using frame As New Bitmap(Path.Combine(dir, "cap0.bmp"))
+            Dim pic As Bitmap = f.Picture1.BackgroundImage
+            Assert.Equal(ImageLayout.Stretch, f.Picture1.BackgroundImageLayout)
+            Assert.Equal(frame.GetPixel(320, 240), pic.GetPixel(320, 240))
+            ' the captured cap0.bmp as File1 of the File window, drawn at its picture box's client size
+            mydir = dir & "/"
+            f.Command20.PerformClick()
+            Dim w As Form4 = Form4.DefInstance
+            Dim file1 As Bitmap = w.Picture2_0.Image
+            Assert.Equal(w.Picture2_0.ClientSize, file1.Size)
+            Assert.Equal(frame.GetPixel(320, 240), file1.GetPixel(file1.Width \ 2, file1.Height \ 2))
+            w.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditedCaptureIsTurnedInAPictureOfTheFrameSize()
         Dim f As Form1 = Form1.DefInstance
         f.HScroll1_0.Value = 27
