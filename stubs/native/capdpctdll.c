@@ -294,7 +294,8 @@ int BitMapCopy(int inno, int otno)
     memcpy(img.px, slot[inno].px, size);
     if (slot_jpg[inno] && (jpg = malloc(slot_jpglen[inno]))) memcpy(jpg, slot_jpg[inno], slot_jpglen[inno]);
     slot_set(otno, &img, jpg, jpg ? slot_jpglen[inno] : 0);
-    return otno != 6 || BitMapDisplay(6);   /* the enlarged view: the monitor calls no BitMapDisplay(6) */
+    if (otno == 6) BitMapDisplay(6);   /* the enlarged view: the monitor calls no BitMapDisplay(6) */
+    return 1;
 }
 
 /* ---- recording ---- */
