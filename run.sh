@@ -1,5 +1,6 @@
 #!/bin/bash
 # Starts one program of the suite under Mono: ./run.sh VBNETDEF|VBNETCTL|USBLAN|VBNETDSP|VBNETEDT|VBNETTST
+# ./run.sh VBNETDSP N (N = 1..5) starts the monitor as machine N through the controller's stand-in vbnetctl_standin.
 # Build first (./test.sh builds everything). Set DISPLAY to show it on a running X server; without one it runs under xvfb-run.
 cd "$(dirname "$0")"
 case "$1" in
@@ -11,4 +12,6 @@ exe="$d/src/bin/Debug/net48/$1.exe"
 [ -f "$exe" ] || dotnet build "$d/src" -v q || exit 1
 cd "$(dirname "$exe")"
 export MONO_IOMAP=all LANG=ja_JP.UTF-8
-if [ -n "$DISPLAY" ]; then exec mono "$1.exe"; else exec xvfb-run -a mono "$1.exe"; fi
+cmd=(mono "$1.exe")
+[ "$1" = VBNETDSP ] && [ -n "$2" ] && cmd=(./vbnetctl_standin "$2")
+if [ -n "$DISPLAY" ]; then exec "${cmd[@]}"; else exec xvfb-run -a "${cmd[@]}"; fi
