@@ -355,15 +355,13 @@ int JpgDispEnd(void) { jpg_datewnd = 0; return 1; }
    unreadable; frame 1.. also gives that record's offset in *at (left alone when there is no such record) */
 static int cap_records(const char *dir, const char *name, int frame, unsigned char **buf, long *at)
 {
-    char p[4200];
-    size_t l = strlen(dir);
+    char p[4096];
     long n, o = 0;
     int k = 0;
-    snprintf(p, sizeof p, "%s%s%s", dir, l && dir[l - 1] != '\\' && dir[l - 1] != '/' ? "/" : "", name);
+    cap_path(p, sizeof p, dir, name);
     if ((n = file_read_all(p, buf)) < 0) return -1;
     while (n - o >= CAP_HDR_LEN) {
-        unsigned char *h = *buf + o + CAP_DATE_LEN;
-        uint32_t sz = h[0] | h[1] << 8 | h[2] << 16 | (uint32_t)h[3] << 24;
+        uint32_t sz = cap_rec_size(*buf + o);
         if (sz > (uint32_t)(n - o - CAP_HDR_LEN)) break;
         if (++k == frame) *at = o;
         o += CAP_HDR_LEN + sz;
@@ -424,8 +422,7 @@ int DspJpgLib(int typ, const char *jpgdir, const char *jpglib, int frame, int Ot
     if (cap_records(jpgdir, jpglib, frame, &buf, &at) < 0) return 0;
     ok = at >= 0;
     if (ok) {
-        unsigned char *h = buf + at + CAP_DATE_LEN;
-        ok = !jpeg_decode(h + 4, h[0] | h[1] << 8 | h[2] << 16 | (long)h[3] << 24, &img);
+        ok = !jpeg_decode(buf + at + CAP_HDR_LEN, cap_rec_size(buf + at), &img);
         memcpy(date, buf + at, CAP_DATE_LEN);
         date[CAP_DATE_LEN] = 0;
     }

@@ -27,14 +27,6 @@ typedef struct {                 /* CAPEDITRECINF of Module1 (20 bytes) */
 static caprec *recs;
 static int nrec, caprecmax, opened;
 
-static void cap_path(char *out, size_t n, const char *dir, const char *name)
-{
-    char tmp[4096];
-    size_t l = strlen(dir);
-    snprintf(tmp, sizeof tmp, "%s%s%s", dir, (l && dir[l - 1] != '\\' && dir[l - 1] != '/') ? "/" : "", name);
-    unix_path(out, tmp, n);
-}
-
 static void session_free(void)
 {
     for (int i = 0; i < nrec; i++) free(recs[i].jpg);
@@ -99,7 +91,7 @@ int CapEditOpen(const char *libdir, const char *fnm)
         int v[6];
         caprec *r;
         if (n - p < CAP_HDR_LEN) break;
-        uint32_t sz = buf[p + 19] | buf[p + 20] << 8 | buf[p + 21] << 16 | (uint32_t)buf[p + 22] << 24;
+        uint32_t sz = cap_rec_size(buf + p);
         if (sz > (uint32_t)(n - p - CAP_HDR_LEN) || !(r = rec_insert(nrec))) break;
         memcpy(r->date, buf + p, CAP_DATE_LEN);
         if (date_parse(r->date, v) || !(r->jpg = malloc(sz ? sz : 1))) { nrec--; break; }

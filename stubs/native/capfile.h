@@ -12,6 +12,24 @@
 #define CAP_JPEG_QUALITY 80   /* a frame or picture stored from a bitmap is encoded at this quality */
 #include <stdio.h>
 #include <stdint.h>
+#include <string.h>
+#include "common.h"
+
+/* The path of archive name in folder dir (either separator), with '/' separators. */
+static inline void cap_path(char *out, size_t n, const char *dir, const char *name)
+{
+    char tmp[4096];
+    size_t l = strlen(dir);
+    snprintf(tmp, sizeof tmp, "%s%s%s", dir, (l && dir[l - 1] != '\\' && dir[l - 1] != '/') ? "/" : "", name);
+    unix_path(out, tmp, n);
+}
+
+/* The JPEG size of the record that starts at rec. */
+static inline uint32_t cap_rec_size(const unsigned char *rec)
+{
+    const unsigned char *h = rec + CAP_DATE_LEN;
+    return h[0] | h[1] << 8 | h[2] << 16 | (uint32_t)h[3] << 24;
+}
 
 /* Writes one record; 1 = ok. */
 static inline int cap_write_rec(FILE *f, const char *date, const unsigned char *jpg, uint32_t len)

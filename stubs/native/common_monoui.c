@@ -52,16 +52,18 @@ static int set_string(MonoObject *obj, MonoClass *klass, const char *setter, con
     return ok;
 }
 
-int control_set_text(intptr_t hwnd, const char *utf8)
+static MonoObject *from_handle(intptr_t hwnd)
 {
-    MonoClass *ctl = swf_class("Control");
     int ok = 1;
     void *args[1] = { &hwnd };
-    MonoObject *c;
-    if (!ctl) return -1;
-    c = call(NULL, ctl, "FromHandle", 1, args, &ok);
-    if (!c) return -1;
-    return set_string(c, ctl, "set_Text", utf8) ? 0 : -1;
+    MonoClass *ctl = swf_class("Control");
+    return ctl ? call(NULL, ctl, "FromHandle", 1, args, &ok) : NULL;
+}
+
+int control_set_text(intptr_t hwnd, const char *utf8)
+{
+    MonoObject *c = from_handle(hwnd);
+    return c && set_string(c, swf_class("Control"), "set_Text", utf8) ? 0 : -1;
 }
 
 int pick_file(const char *initial, const char *title, const char *filter, char *out, size_t n)
@@ -121,14 +123,6 @@ static MonoObject *gdi_new(const char *name, const char *ctor, void **args)
         mono_runtime_invoke(m, o, args, &exc);
     }
     return exc ? NULL : o;
-}
-
-static MonoObject *from_handle(intptr_t hwnd)
-{
-    int ok = 1;
-    void *args[1] = { &hwnd };
-    MonoClass *ctl = swf_class("Control");
-    return ctl ? call(NULL, ctl, "FromHandle", 1, args, &ok) : NULL;
 }
 
 int control_show_dib(intptr_t hwnd, const dib24 *img)
