@@ -32,7 +32,7 @@ Friend Class Form5
 
         ' Val returns 0 for text that is not a number, and the lower-bound check then rejects it.
         ' Assigning to Integer rounds fractions, so "2.5" becomes 2.
-        tm = Val(Text1.Text)
+        tm = Math.Max(-1, Math.Min(61, Val(Text1.Text)))
         If tm < 1 Then
             MsgBox("最小間隔は１秒です")
             Exit Sub

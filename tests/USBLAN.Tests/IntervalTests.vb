@@ -32,7 +32,9 @@ Public Class IntervalTests
         dlg.Command1.PerformClick()
         dlg.Text1.Text = "61"
         dlg.Command1.PerformClick()
-        Assert.Equal({"最小間隔は１秒です", "最大間隔は60秒です"}, Dialogs.Messages)
+        dlg.Text1.Text = "99999999999"
+        dlg.Command1.PerformClick()
+        Assert.Equal({"最小間隔は１秒です", "最大間隔は60秒です", "最大間隔は60秒です"}, Dialogs.Messages)
         Assert.False(dlg.IsDisposed)
         Assert.Equal(3000, captime)
         dlg.Command2.PerformClick()
