@@ -451,6 +451,7 @@ Friend Class Form3
 			Input(1, pbufhd)
 			' A different header leaves ist2 at 0, so the defaults below are used.
 			If pbufhd = "VBNETDSP V4.0" Then
+				Err.Clear()
 				
 				' Reads must follow the exact field order Command5_Click writes, six lines of nine
 				' fields each.
@@ -568,13 +569,13 @@ Friend Class Form3
 					cmb4arry(ii).Text = LTrim(Str(Val(pbuf8(ii)) - 10))
 				Next 
 				
-				ist2 = 1
+				If Err.Number = 0 Then ist2 = 1
 			End If
 			
 			FileClose(1)
 		End If
 		
-		' Defaults apply when the file is missing or its header does not match.
+		' Defaults apply when the file is missing, its header does not match, or its fields cannot be read.
 		If ist2 = 0 Then
 			opt1arry(1).Checked = True
 			txt1arry(0).Text = "C:\CAP\CAP1\WK1"

@@ -81,6 +81,13 @@ Public Class MonitorTests
         Assert.True(s.Option1_2.Checked)
         Assert.Equal(2, crtmode)
         Assert.Equal(dir, s.Text3.Text)
+        ' A file cut short after the first camera's line gives the defaults, not half its values.
+        s.Command2.PerformClick()
+        EndExec_Set()
+        File.WriteAllLines(Mydir & "vbnetdsp.ini", lines.Take(2).ToArray())
+        s = Start()
+        Assert.Equal("C:\CAP\CAP1\WK1", s.Text1_0.Text)
+        Assert.Equal(CheckState.Unchecked, s.Check1.CheckState)
     End Sub
 
     <Fact>
