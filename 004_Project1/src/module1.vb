@@ -327,6 +327,7 @@ Module Module1
         pos = ct - 1
 
         For ct = 1 To Len(nm)
+            If pos < 1 Then Exit For
             If Mid(nm, pos, 1) = "\" Then
                 ' The result keeps the trailing "\".
                 GetPathnm = Left(nm, pos)
@@ -484,6 +485,7 @@ Module Module1
         ' The control file name is relative, so the current directory must be Mydir before the
         ' existence check and the open below.
         ChDir(Mydir)                    '// C:\PAL\CON1-8
+        On Error GoTo rderr
 
         If System.IO.File.Exists(ctlfnm) = False Then
             '新規作成                        2005/02
@@ -589,9 +591,14 @@ Module Module1
 
         End If
 
-        ' Under On Error Resume Next a failed read does not stop the load, so 1 only means the
-        ' file existed and every checked directory was found.
+        ' A failed read stops the load and returns 0, so 1 means the file was read and every
+        ' checked directory was found.
         inifileset = 1
+        Exit Function
+
+rderr:
+        FileClose(1)
+        inifileset = 0
 
     End Function
 
