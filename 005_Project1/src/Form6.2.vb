@@ -604,7 +604,7 @@ Partial Friend Class Form6
 			retimg = CType(obj.GetData(DataFormats.Bitmap, True), Image)
 			PictureBox1.Image = retimg
 			Call PictureBox1.Image.Save(bmtfpath)
-			Call PictureBox1.Dispose()
+			Call PictureBox1.Image.Dispose()
 			PictureBox1.Image = Nothing
 
 			bmapfpath = tempdir & bmapfnm

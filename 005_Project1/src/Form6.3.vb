@@ -16,12 +16,16 @@ Partial Friend Class Form6
         ' Stays 0 unless Get_bmtfile returns 0.
         imgfsw = 0
         Dim fs As New IO.FileStream(ifnm, IO.FileMode.Open, IO.FileAccess.Read)
-        Dim img As Bitmap = Bitmap.FromStream(fs)
-        fs.Close()
+        Dim img As Bitmap
+        Try
+            img = Bitmap.FromStream(fs)
+        Finally
+            fs.Close()
+        End Try
         PictureBox1.Image = New Bitmap(img)
         PictureBox1.Image.Save(cnvwnm, System.Drawing.Imaging.ImageFormat.Bmp)
 
-        PictureBox1.Dispose()
+        PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
         img.Dispose()
 
