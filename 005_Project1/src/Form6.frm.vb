@@ -94,6 +94,11 @@ Partial Friend Class Form6
 		imgfsw = 0
 		' The displayed frame is released before the temp file is removed; File.Delete does not
 		' throw when the file is absent.
+		If imagsw = 1 Then
+			Form8.DefInstance.Picture1.Image = Nothing
+			Form8.DefInstance.Visible = False
+			imagsw = 0
+		End If
 		If Image1.Image Is Nothing = False Then
 			Image1.Image.Dispose()
 			Image1.Image = Nothing

@@ -150,8 +150,10 @@ Public Class EditorTests
         Assert.Same(f.Image1.Image, Form8.DefInstance.Picture1.Image)
         click.Invoke(f.Image1, {EventArgs.Empty})
         Assert.False(Form8.DefInstance.Visible)
-        f.Command14.PerformClick()
+        ' Closing the editor while the preview shows its frame hides the preview as well.
+        click.Invoke(f.Image1, {EventArgs.Empty})
         CloseEditor()
+        Assert.False(Form8.DefInstance.Visible)
     End Sub
 
     <Fact>
