@@ -66,7 +66,7 @@ Module Module1
     Const STANDARD_RIGHTS_REQUIRED As Integer = &HFF0000
     Const SYNCHRONIZE As Integer = &H100000
     Const MUTANT_QUERY_STATE As Short = &H1
-    Public Const MUTEX_ALL_ACCESS As Boolean = STANDARD_RIGHTS_REQUIRED Or SYNCHRONIZE Or MUTANT_QUERY_STATE
+    Public Const MUTEX_ALL_ACCESS As Integer = STANDARD_RIGHTS_REQUIRED Or SYNCHRONIZE Or MUTANT_QUERY_STATE
     Public hdrawdibDc As Integer
     ''' <summary>
     ''' Field order and sizes are the layout passed by reference to the native library, so do not
@@ -240,7 +240,7 @@ Module Module1
     Public Declare Function OpenMutexA Lib "kernel32" (ByVal Access As Integer, ByVal Handle As Integer, ByVal lpName As String) As Integer
     Public Declare Function ReleaseMutex Lib "kernel32" (ByVal hndl As Integer) As Integer
     Public Declare Function CloseHandle Lib "kernel32" (ByVal hndl As Integer) As Integer
-    Public Declare Function InvalidateRect Lib "user32" (ByVal hwnd As Long, ByVal rect As System.Drawing.Rectangle, ByVal flg As Long) As Long
+    Public Declare Function InvalidateRect Lib "user32" (ByVal hwnd As Integer, ByRef rect As System.Drawing.Rectangle, ByVal flg As Integer) As Integer
     Public Declare Function SendMessageA Lib "user32" (ByVal hwnd As Integer, ByVal msg As Integer, ByVal wpara As Integer, ByVal lpara As Integer) As Integer
     Public Declare Function GetDC Lib "user32" (ByVal hwnd As Integer) As Integer
     Public Declare Function GetClientRect Lib "user32" (ByVal hwnd As Integer, ByRef lpRect As tagRECT) As Integer
@@ -257,7 +257,7 @@ Module Module1
     Public Declare Function SelectObject Lib "gdi32" (ByVal hdc As Integer, ByVal obj As Integer) As Integer
     Public Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As Integer) As Integer
     Public Declare Function GetMapMode Lib "gdi32" (ByVal hdc As Integer) As Integer
-    Public Declare Function SetMapMode Lib "gdi32" (ByVal hdc As Integer, ByRef mapmode As Integer) As Integer
+    Public Declare Function SetMapMode Lib "gdi32" (ByVal hdc As Integer, ByVal mapmode As Integer) As Integer
     Public Declare Function BitBlt Lib "gdi32" (ByVal hdcDest As Integer, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As Integer, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Integer
     Public Declare Function SetDIBitsToDevice Lib "gdi32" (ByVal hdc As Integer, ByVal XDest As Integer, ByVal YDest As Integer, ByVal dwWidth As Integer, ByVal dwHeight As Integer, ByVal XSrc As Integer, ByVal YSrc As Integer, ByVal uStartScan As Integer, ByVal cScanLines As Integer, ByRef lpvBits As Byte, ByRef lpbmi As tagBITMAPINFOHEADER, ByVal fuColorUse As Integer) As Integer
     Public Declare Function DrawDibOpen Lib "msvfw32" () As Integer

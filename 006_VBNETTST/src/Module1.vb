@@ -43,7 +43,7 @@ Module Module1
 	Declare Function SelectObject Lib "gdi32" (ByVal hdc As Integer, ByVal obj As Integer) As Integer
 	Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As Integer) As Integer
 	Declare Function GetMapMode Lib "gdi32" (ByVal hdc As Integer) As Integer
-	Declare Function SetMapMode Lib "gdi32" (ByVal hdc As Integer, ByRef mapmode As Integer) As Integer
+	Declare Function SetMapMode Lib "gdi32" (ByVal hdc As Integer, ByVal mapmode As Integer) As Integer
 	Declare Function BitBlt Lib "gdi32" (ByVal hdcDest As Integer, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As Integer, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Integer
 	
 	Public Const DIB_RGB_COLORS As Short = 0

@@ -128,7 +128,7 @@ int GetMapMode(int hdc)
 }
 
 /* Only MM_TEXT is kept; the previous mode is returned for a valid mode (1..8), 0 otherwise. */
-int SetMapMode(int hdc, intptr_t mode)
+int SetMapMode(int hdc, int mode)
 {
     return (obj(hdc, GDI_WNDDC) || obj(hdc, GDI_MEMDC)) && mode >= 1 && mode <= 8 ? MM_TEXT : 0;
 }
