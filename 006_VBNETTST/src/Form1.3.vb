@@ -402,6 +402,7 @@ Partial Friend Class Form1
 			End If
 			' Wflg is set to 1 and written to cap.ctl before any image is written, so the file
 			' shows a write in progress until the final write sets it to 9 for BMP or 8 for JPG.
+			Err.Clear()
 			imghed.Wflg = 1
 			FileOpen(1, outfile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default, -1)
 			FilePut(1, imghed, -1)
@@ -467,6 +468,10 @@ Partial Friend Class Form1
 				' For JPG the return value is shown as the output size in bytes.
 				Label9.Text = ret.ToString("###,##0 Byte ")
 				imghed.Wflg = 8
+			End If
+			If Err.Number <> 0 Then
+				ret = VideoUnlock()
+				Exit Sub
 			End If
 			' ビデオから静止画を取り込む終了
 			FileOpen(1, outfile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default, -1)

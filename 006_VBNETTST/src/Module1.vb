@@ -516,8 +516,8 @@ err2_4:
 		tstr3 = tstr3 & " " & tstr2
 		
 		
-		' Errors are skipped, so this 1 stays the result even when a file step fails. Only a
-		' failed bitmap check returns 0.
+		' A failed bitmap check returns 0, and so does an error from the control file's first write
+		' on, which leaves the send unfinished in cap.ctl.
 		BmpSend = 1
 		
 		' The working folder is set because bitmapfchk below gets the bare file name and must find
@@ -544,6 +544,7 @@ err2_4:
 		
 		' cap.ctl is rewritten with Wflg 1 before the image goes out and with Wflg 7 after, so a
 		' reader of the control file can tell a transfer in progress from a finished one.
+		Err.Clear()
 		ctlinf.Wflg = 1
 		FileOpen(1, snddir & ctlfnm, OpenMode.Binary)
 		FilePut(1, ctlinf)
@@ -601,6 +602,8 @@ err2_4:
 			ct = BmpEdit(Form1.DefInstance.Picture1.Handle.ToInt32, Form1.DefInstance.Text4.Handle.ToInt32, mydir & cwfnm, snddir & cwfnm, jpgcnt, txtlmg, tmsec)
 			
 		End If
+		
+		If Err.Number <> 0 Then BmpSend = 0 : Exit Function
 		
 		
 		''フォーマットデータ格納.//
