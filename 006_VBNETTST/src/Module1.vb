@@ -39,6 +39,7 @@ Module Module1
 	Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As Integer, ByVal nx As Integer, ByVal ny As Integer) As Integer
 	Declare Function GetObjectA Lib "gdi32" (ByVal hgdiobj As Integer, ByVal nblen As Integer, ByRef bmpobj As tagBITMAP) As Integer
 	Declare Function DeleteObject Lib "gdi32" (ByVal hObject As Integer) As Integer
+	Declare Function DeleteDC Lib "gdi32" (ByVal hdc As Integer) As Integer
 	Declare Function GetDIBits Lib "gdi32" (ByVal in_hDC As Integer, ByVal in_hbmp As Integer, ByVal st As Integer, ByVal lsu As Integer, ByRef to_hbit As Byte, ByRef bmp As tagBITMAPINFOHEADER, ByVal typ As Integer) As Integer
 	Declare Function SelectObject Lib "gdi32" (ByVal hdc As Integer, ByVal obj As Integer) As Integer
 	Declare Function CreateCompatibleDC Lib "gdi32" (ByVal hdc As Integer) As Integer
@@ -944,7 +945,7 @@ err2_4:
 		
 		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, 0)
 		
-		ct = DeleteObject(savhdc)
+		ct = DeleteDC(savhdc)
 		ct = DeleteObject(hbmp)
 		ct = DeleteObject(savhbmp)
 		
@@ -1162,7 +1163,7 @@ err2_4:
 		
 		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, 0)
 		
-		ct = DeleteObject(savhdc)
+		ct = DeleteDC(savhdc)
 		ct = DeleteObject(hbmp)
 		ct = DeleteObject(savhbmp)
 		
