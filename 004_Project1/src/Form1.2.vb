@@ -70,7 +70,7 @@ Partial Friend Class Form1
             lblsvdt(1) = lbl1arry(0).Left
             lblsvdt(2) = lbl1arry(0).Width
             lblsvdt(3) = lbl1arry(0).Height
-            owndstyle = GetWindowLongA(DefInstance.Handle.ToInt32, -16) ' GWL_STYLE
+            owndstyle = GetWindowLongA(DefInstance.Handle.ToInt32, GWL_STYLE)
         End If
         fmzom = 3
         Full.Enabled = True
@@ -79,8 +79,8 @@ Partial Friend Class Form1
         Auto_Renamed.Enabled = False
         ' The form is hidden while its window style is changed and shown again afterwards.
         DefInstance.Visible = False
-        Styl = owndstyle And Not &HC00000 ' remove caption
-        ret = SetWindowLongA(DefInstance.Handle.ToInt32, -16, Styl)
+        Styl = owndstyle And Not WS_CAPTION ' remove caption
+        ret = SetWindowLongA(DefInstance.Handle.ToInt32, GWL_STYLE, Styl)
         DefInstance.Visible = True
 
         Dim waku As Integer
@@ -107,17 +107,17 @@ Partial Friend Class Form1
         Dim a_start As Integer
         Dim b_start As Integer
 
-        Y_pix = GetSystemMetrics(1) ' SM_CYSCREEN
-        X_pix = GetSystemMetrics(0) ' SM_CXSCREEN
+        Y_pix = GetSystemMetrics(SM_CYSCREEN)
+        X_pix = GetSystemMetrics(SM_CXSCREEN)
         ' Y_bai and X_bai are the rounded ratios of the screen bounds to the system metrics,
         ' normally 1080 / 1080 = 1. System metric sizes are scaled by them.
         Y_bai = CInt(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / Y_pix)
         X_bai = CInt(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / X_pix)
 
-        ch_hi = GetSystemMetrics(15) * Y_bai ' SM_CYMENU
-        tenc = GetSystemMetrics(4) * Y_bai ' SM_CYCAPTION
-        mitop = GetSystemMetrics(5) * Y_bai ' SM_CXBORDER
-        miside = GetSystemMetrics(6) * Y_bai ' SM_CYBORDER
+        ch_hi = GetSystemMetrics(SM_CYMENU) * Y_bai
+        tenc = GetSystemMetrics(SM_CYCAPTION) * Y_bai
+        mitop = GetSystemMetrics(SM_CXBORDER) * Y_bai
+        miside = GetSystemMetrics(SM_CYBORDER) * Y_bai
 
         h_forms = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height - tenc
         w_forms = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width

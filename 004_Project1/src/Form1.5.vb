@@ -125,10 +125,10 @@ Partial Friend Class Form1
 		' 1080 = 1.
 		hdkoho = Screen.PrimaryScreen.Bounds.Height / nofrmy
 		wdkoho = Screen.PrimaryScreen.Bounds.Width / nofrmx
-		tskbx = GetSystemMetrics(15) * hdkoho
-		tskby = GetSystemMetrics(4) * hdkoho
-		tskwx = GetSystemMetrics(5) * hdkoho
-		tskwy = GetSystemMetrics(6) * hdkoho
+		tskbx = GetSystemMetrics(SM_CYMENU) * hdkoho
+		tskby = GetSystemMetrics(SM_CYCAPTION) * hdkoho
+		tskwx = GetSystemMetrics(SM_CXBORDER) * hdkoho
+		tskwy = GetSystemMetrics(SM_CYBORDER) * hdkoho
 		
 		wsout = Screen.PrimaryScreen.Bounds.Width
 		' tskbx is taken off the window height here, and again from each row height (hit) below.
@@ -145,8 +145,8 @@ Partial Friend Class Form1
 		
 		' The form is hidden while its style changes and shown again afterwards.
 		Form1.DefInstance.Visible = False
-		' Clears only the &HC00000 bits and keeps every other bit of the saved style.
-		WreNws = owndstyle And Not &HC00000
+		' Clears only the WS_CAPTION bits and keeps every other bit of the saved style.
+		WreNws = owndstyle And Not WS_CAPTION
 		WreNns = SetWindowLongA(Form1.DefInstance.Handle.ToInt32, GWL_STYLE, WreNws)
 		
 		Form1.DefInstance.Visible = True

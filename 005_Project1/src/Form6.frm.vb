@@ -472,7 +472,7 @@ Partial Friend Class Form6
 		bmif.biYPelsPerMeter = 0
 		bmif.biClrUsed = 0
 		bmif.biClrImportant = 0
-		ksw = GetDIBits(cdc, sob, 0, bmp.bmHeight, wkbf(0), bmif, 0)
+		ksw = GetDIBits(cdc, sob, 0, bmp.bmHeight, wkbf(0), bmif, DIB_RGB_COLORS)
 		ksw = DeleteDC(cdc)
 		ksw = DeleteObject(sob)
 		ksw = DeleteObject(cob)

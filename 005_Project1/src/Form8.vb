@@ -31,15 +31,15 @@ Friend Class Form8
 		Picture1.Top = 0
 		Picture1.Left = 0
 		' 画面解像度の取得
-		cy = GetSystemMetrics(1)
-		cx = GetSystemMetrics(0)
+		cy = GetSystemMetrics(SM_CYSCREEN)
+		cx = GetSystemMetrics(SM_CXSCREEN)
 		' Twips per pixel, rounded to an Integer; e.g. 15360 twips over 1024 pixels gives 15.
 		picy = VB6.PixelsToTwipsY(Windows.Forms.Screen.PrimaryScreen.Bounds.Height) / cy
 		picx = VB6.PixelsToTwipsX(Windows.Forms.Screen.PrimaryScreen.Bounds.Width) / cx
 		' スクロールバーの幅を取得
-		mln = GetSystemMetrics(15) * picy
+		mln = GetSystemMetrics(SM_CYMENU) * picy
 		' キャプション/ステータスバーの高さ取得
-		hln = GetSystemMetrics(4) * picy
+		hln = GetSystemMetrics(SM_CYCAPTION) * picy
 		' hln is in twips, so the usable height leaves room for one caption bar.
 		scy = VB6.PixelsToTwipsY(Windows.Forms.Screen.PrimaryScreen.Bounds.Height) - (hln)
 		scx = VB6.PixelsToTwipsX(Windows.Forms.Screen.PrimaryScreen.Bounds.Width)

@@ -943,7 +943,7 @@ err2_4:
 			.biClrImportant = 0
 		End With
 		
-		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, 0)
+		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, DIB_RGB_COLORS)
 		
 		ct = DeleteDC(savhdc)
 		ct = DeleteObject(hbmp)
@@ -1161,7 +1161,7 @@ err2_4:
 			.biClrImportant = 0
 		End With
 		
-		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, 0)
+		ct = GetDIBits(savhdc, hbmp, 0, bmpobj.bmHeight, wkbf(0), fmt, DIB_RGB_COLORS)
 		
 		ct = DeleteDC(savhdc)
 		ct = DeleteObject(hbmp)
