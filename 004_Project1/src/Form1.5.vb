@@ -103,8 +103,8 @@ Partial Friend Class Form1
 				frm1arry(dsp).Visible = False
 			End If
 		Next 
-		Dim WreNws As Integer
-		Dim WreNns As Integer
+		Dim setdstyle As Integer
+		Dim ow As Integer
 		
 		Dim nofrmy As Integer
 		Dim nofrmx As Integer
@@ -146,8 +146,8 @@ Partial Friend Class Form1
 		' The form is hidden while its style changes and shown again afterwards.
 		Form1.DefInstance.Visible = False
 		' Clears only the WS_CAPTION bits and keeps every other bit of the saved style.
-		WreNws = owndstyle And Not WS_CAPTION
-		WreNns = SetWindowLongA(Form1.DefInstance.Handle.ToInt32, GWL_STYLE, WreNws)
+		setdstyle = owndstyle And Not WS_CAPTION
+		ow = SetWindowLongA(Form1.DefInstance.Handle.ToInt32, GWL_STYLE, setdstyle)
 		
 		Form1.DefInstance.Visible = True
 
