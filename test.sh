@@ -7,7 +7,7 @@ runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export MONO_IOMAP=all LANG=ja_JP.UTF-8
 passed=0; failed=0; rc=0
 for dll in tests/*.Tests/bin/Debug/net48/*.Tests.dll; do
-  out=$(cd "$(dirname "$dll")" && timeout 900 xvfb-run -a mono "$runner/xunit.console.exe" "$(basename "$dll")" -parallel none -noshadow -noappdomain 2>&1)
+  out=$(cd "$(dirname "$dll")" && timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner/xunit.console.exe" "$(basename "$dll")" -parallel none -noshadow -noappdomain 2>&1)
   r=$?
   echo "$out" | grep -vE "Gtk-WARNING|Using the fallback|^$"
   line=$(echo "$out" | grep -E "Total: [0-9]+" | tail -1)

@@ -174,7 +174,7 @@ Partial Friend Class Form1
 			' banker's rounding.
 			If yf < yfm3 Then
 				picarry(dsp).Height = yf
-				frm1arry(dsp).Height = picarry(dsp).Height + (tskwy * 2)
+				frm1arry(dsp).Height = picarry(dsp).Height + txh + (tskwy * 2)
 			Else
 				picarry(dsp).Height = yfm3
 				picarry(dsp).Width = yfm3 * 1.333
@@ -216,7 +216,7 @@ Partial Friend Class Form1
 				yfm3 = frm1arry(dsp).Height - txh - tskwy
 				If yf < yfm3 Then
 					picarry(dsp).Height = yf
-					frm1arry(dsp).Height = picarry(dsp).Height + (tskwy * 2)
+					frm1arry(dsp).Height = picarry(dsp).Height + txh + (tskwy * 2)
 				Else
 					picarry(dsp).Height = yfm3
 					picarry(dsp).Width = yfm3 * 1.333
@@ -265,7 +265,7 @@ Partial Friend Class Form1
 				yfm3 = frm1arry(dsp).Height - txh - tskwy
 				If yf < yfm3 Then
 					picarry(dsp).Height = yf
-					frm1arry(dsp).Height = picarry(dsp).Height + (tskwy * 2)
+					frm1arry(dsp).Height = picarry(dsp).Height + txh + (tskwy * 2)
 				Else
 					picarry(dsp).Height = yfm3
 					picarry(dsp).Width = yfm3 * 1.333
@@ -319,7 +319,7 @@ Partial Friend Class Form1
 				yfm3 = frm1arry(dsp).Height - txh - tskwy
 				If yf < yfm3 Then
 					picarry(dsp).Height = yf
-					frm1arry(dsp).Height = picarry(dsp).Height + (tskwy * 2)
+					frm1arry(dsp).Height = picarry(dsp).Height + txh + (tskwy * 2)
 				Else
 					picarry(dsp).Height = yfm3
 					picarry(dsp).Width = yfm3 * 1.333

@@ -231,6 +231,8 @@ Public Class MonitorTests
         Dim f As Form1 = Monitor()
         f.ZoomUp.PerformClick()
         Assert.False(f.Command1_0.Visible)
+        ' On test.sh's 1280x1024 screen the 4:3 picture fits the height, and its panel must hold it below the caption.
+        Assert.InRange(f.Picture1_0.Bottom, 0, f.Frame1_0.Height)
         f.Normal.PerformClick()
         Assert.True(f.Command1_0.Visible)
         Assert.False(f.Command1_0.Enabled)
