@@ -172,7 +172,7 @@ Module Module1
     End Structure
     Structure JPEGDATA_INF
         Dim dsize As Integer
-        <VBFixedString(64), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=64)> Public data As Byte
+        <VBFixedString(64), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=64)> Public data As String
     End Structure
     Public form9obj As Object
     Structure tagRECT
